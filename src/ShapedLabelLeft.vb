@@ -1,0 +1,112 @@
+Imports System.ComponentModel
+Imports System.Windows.Forms
+Imports System.Drawing
+Imports System.Drawing.Drawing2D
+
+
+''' <summary>
+''' Label whose left corners are cut diagonally and whose right side is square from top to bottom.
+''' </summary>
+Public Class ShapedLabelLeft
+    Inherits Label
+
+#Region "Variables"
+    Private Shared ReadOnly penWidth As Single = 2.0F
+    Private pen As Pen = New Pen(_borderColor, penWidth)
+    Private _borderColor As Color = Color.Transparent
+    Private _edge As Integer = 2
+
+#End Region
+
+#Region "Functions"
+    <Browsable(True)> _
+    Public Property BorderColor() As Color
+        Get
+            Return _borderColor
+        End Get
+        Set(ByVal value As Color)
+            _borderColor = value
+            pen = New Pen(_borderColor, penWidth)
+            Invalidate()
+        End Set
+    End Property
+
+    Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+        MyBase.OnPaint(e)
+        ExtendedDraw(e)
+    End Sub
+
+    <Browsable(True)> _
+    Public Property Edge() As Integer
+        Get
+            Return _edge
+        End Get
+        Set(ByVal value As Integer)
+            _edge = value
+            Invalidate()
+        End Set
+    End Property
+#End Region
+
+
+#Region "Code to do the rounded corners"
+
+    Private Function GetLeftUpper(ByVal e As Integer) As Rectangle
+        Dim rect As New Rectangle(0, 0, e, e)
+        Return rect
+    End Function
+
+    Private Function GetRightUpper(ByVal e As Integer) As Rectangle
+        Dim rect As New Rectangle(Width - e, 0, e, e)
+        Return rect
+    End Function
+
+    Private Function GetRightLower(ByVal e As Integer) As Rectangle
+        Dim rect As Rectangle = New Rectangle(Width - e, Height - e, e, e)
+        Return rect
+    End Function
+
+    Private Function GetLeftLower(ByVal e As Integer) As Rectangle
+        Dim rect As New Rectangle(0, Height - e, e, e)
+        Return rect
+    End Function
+
+    ''' <summary>
+    ''' The outline is rebuilt on every paint, so a resize or a new Edge reshapes it.
+    ''' </summary>
+    Private Sub ExtendedDraw(ByVal e As PaintEventArgs)
+        e.Graphics.SmoothingMode = SmoothingMode.AntiAlias
+
+        Dim grafPath As New GraphicsPath()
+        grafPath.StartFigure()
+
+        'กำหนดรูปทรง path ให้มุมซ้ายบน
+        grafPath.AddArc(GetLeftUpper(Edge), 180, 0)
+
+        grafPath.AddLine(Edge, 0, Width - Edge, 0)
+
+        'กำหนดรูปทรง path ให้มุมขวาบน
+        grafPath.AddArc(GetRightUpper(Edge), 270, 0)
+
+        ' This runs the full height at x = Width. The right-hand arc points land on this edge, so
+        ' neither right corner is cut.
+        grafPath.AddLine(Width, 0, Width, Height)
+
+        'กำหนดรูปทรง path ให้มุมขวาล่าง
+        grafPath.AddArc(GetRightLower(Edge), 0, 0)
+
+        grafPath.AddLine(Width, Height, Edge, Height)
+
+        'กำหนดรูปทรง path ให้มุมซ้ายล่าง
+        grafPath.AddArc(GetLeftLower(Edge), 90, 0)
+
+        ' With Edge 2 the bottom-left cut runs from (1, Height) to (0, Height - 2).
+        grafPath.AddLine(0, Height - Edge, 0, Edge)
+
+        grafPath.CloseFigure()
+
+        ' Pixels outside the path are neither shown nor clicked.
+        Region = New Region(grafPath)
+    End Sub
+#End Region
+End Class
