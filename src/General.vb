@@ -93,7 +93,7 @@ Module General
     End Function
 
     Public Function sortByIndex(inArr As Object, inCol As Integer, srtArr As Object, asc As Boolean)
-        Dim outArr(UBound(inArr), UBound(inArr, 2)), i As Integer, c As Integer, m As Integer
+        Dim outArr(UBound(inArr), UBound(inArr, 2)) As Object, i As Integer, c As Integer, m As Integer
 
         For i = 0 To UBound(inArr)
             m = findMatchArr(inArr, srtArr(i), inCol, 0)
@@ -156,7 +156,7 @@ Module General
     End Function
 
     Public Function createOneDimArr(inArr As Object, col As Integer)
-        Dim outArr(UBound(inArr)), i As Integer
+        Dim outArr(UBound(inArr)) As Object, i As Integer
 
         For i = 0 To UBound(inArr)
             outArr(i) = inArr(i, col)
