@@ -33,12 +33,16 @@ Public Class FormBackEnd
         Dim i1 As Integer
         Dim i2 As Integer
 
-        ' One row per team: team code, then that team's rotation index. It restarts at 0 on every
-        ' run.
+        ' One row per team (desTeams rows 1-30, below the header): team code, then that team's
+        ' rotation index. It restarts at 0 on every run.
         Dim teamArray(29, 1) As Object
+        ' simProb reads the globals gameType and homeTeamRow, so the main form's are kept here and
+        ' restored after the run.
+        Dim gameTypeHold As String = gameType
+        Dim homeTeamRowHold As Integer = homeTeamRow
         For pitCol As Integer = 0 To 29
 
-            teamArray(pitCol, 0) = desTeams(pitCol, 0)
+            teamArray(pitCol, 0) = desTeams(pitCol + 1, 0)
             teamArray(pitCol, 1) = 0
         Next pitCol
 
@@ -47,7 +51,7 @@ Public Class FormBackEnd
             ' instead of stopping at once.
             If cancelSim = True Then
                 cancelSim = False
-                Exit Sub
+                Exit For
             End If
 
             ' Slots are reset for every game so that a non-NL game always passes 0 to simProb.
@@ -63,6 +67,7 @@ Public Class FormBackEnd
                 LabelProgress.Text = numGamesSimmed & "/2430"
 
                 gameId = schedule(i, 0)
+                x = CInt(schedule(i, 1))
                 gameType = schedule(i, 4)
                 awayTeam = schedule(i, 6)
                 homeTeam = schedule(i, 7)
@@ -115,18 +120,18 @@ Public Class FormBackEnd
 
                 ' For NL team, check to see if they are starting the pitcher that day
                 If desTeams(homeTeamRow, 3) = "NL" AndAlso gameType <> "S" Then
-                    If awayPitcher = "999999" Then
+                    If awayStarter = "999999" Then
                         awayPitcherSlot = 8
                     Else
-                        awayPitcherSlot = findMatchArr(awayLineup, awayPitcher, 0, 0, False)
+                        awayPitcherSlot = findMatchArr(storeAwayLineup, awayStarter, 0, 0, False)
                     End If
                     If awayPitcherSlot = 0 Then
                         awayPitcherSlot = 8
                     End If
-                    If homePitcher = "999999" Then
+                    If homeStarter = "999999" Then
                         homePitcherSlot = 8
                     Else
-                        homePitcherSlot = findMatchArr(homeLineup, homePitcher, 0, 0, False)
+                        homePitcherSlot = findMatchArr(storeHomeLineup, homeStarter, 0, 0, False)
                     End If
                     If homePitcherSlot = 0 Then
                         homePitcherSlot = 8
@@ -139,7 +144,7 @@ Public Class FormBackEnd
                 prob = simProb(gameId, homeStarter, storeHomeBullpen, storeAwayLineup, desTeams(homeTeamRow, 3), -0.016, pf, platoonSplits, False, False, awayPitcherSlot)
                 probPitAway = simProb(gameId, awayStarter, storeAwayBullpen, storeHomeLineup, desTeams(homeTeamRow, 3), 0.016, pf, platoonSplits, False, False, homePitcherSlot)
 
-                resultArrT = simAlgo(prob(0), probPitAway(0), prob(1), probPitAway(1), probPitAway(2), prob(2), probPitAway(3), prob(3), probPitAway(4), prob(4), prob(5), probPitAway(5), x, desTeams(homeTeamRow, 2), True, 100, False, 0.5, 0.5, True, gameType)
+                resultArrT = simAlgo(prob(0), probPitAway(0), prob(1), probPitAway(1), probPitAway(2), prob(2), probPitAway(3), prob(3), probPitAway(4), prob(4), prob(5), probPitAway(5), x, desTeams(homeTeamRow, 3), True, 100, False, 0.5, 0.5, True, gameType)
 
                 ' Write into user folder
                 On Error Resume Next
@@ -155,6 +160,8 @@ Public Class FormBackEnd
             End If
         Next
 
+        gameType = gameTypeHold
+        homeTeamRow = homeTeamRowHold
         FormMain.ToolStripStatusLabel1.Text = "Ready"
         Application.DoEvents()
 

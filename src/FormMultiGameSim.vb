@@ -29,10 +29,11 @@ Public Class FormMultiGameSim
         Dim selectedGames As Integer = 0
         Dim simmedGames As Integer = 0
         Dim awayProb As Object, homeProb As Object
-        ' The loop overwrites gameID and gameRow, so the current game is kept here and restored
-        ' after the run.
+        ' The loop overwrites gameID, gameRow and gameDate, so the current game is kept here and
+        ' restored after the run.
         Dim gameIDhold As String = gameID
         Dim gameRowhold As Integer = gameRow
+        Dim gameDateHold As Integer = gameDate
 
         Dim probArrAway(8) As Object
         Dim probArrHome(8) As Object
@@ -50,7 +51,7 @@ Public Class FormMultiGameSim
         Next
         For d = 0 To ListViewMultiGame.Items.Count - 1
             ' Pause is seen only here, before the next game, so a game already started still
-            ' finishes and is saved.
+            ' finishes and is saved; the shown game is then restored below.
             If cancelSim = True Then
                 cancelSim = False
                 multiSim = False
@@ -59,7 +60,7 @@ Public Class FormMultiGameSim
                 LabelSimGames.Text = "Ready"
                 PanelSim2.Visible = False
                 PanelSim3.Width = 0
-                Exit Sub
+                Exit For
             End If
             If ListViewMultiGame.Items(d).Selected = True Then
                 simmedGames += 1
@@ -68,6 +69,7 @@ Public Class FormMultiGameSim
                 ' Maps list row d back to its schedule row.
                 gameRow = d + 1
                 gameID = schedule(gameRow, 0)
+                gameDate = CInt(schedule(gameRow, 1))
                 startMacroOn = True
                 ' The main form is switched to this game, so the pitchers, lineups and bullpens
                 ' read below belong to it.
@@ -154,6 +156,7 @@ Public Class FormMultiGameSim
         ' Restores the game shown before the run and reloads the main form for it.
         gameID = gameIDhold
         gameRow = gameRowhold
+        gameDate = gameDateHold
         startMacroOn = True
         startMacro()
         gameChange = True
@@ -189,6 +192,5 @@ Public Class FormMultiGameSim
     Private Sub PictureBoxPause_Click(sender As Object, e As EventArgs) Handles PictureBoxPause.Click
         ' The running loop clears cancelSim when it stops.
         cancelSim = True
-        multiSim = False
     End Sub
 End Class

@@ -52,8 +52,9 @@ Module General
                         'get last match
                         r = i
                         findMatchArr = r
-                        Do Until matchElement <> tempArr(matchColRow, r) Or r = UBound(tempArr, 2)
+                        Do Until matchElement <> tempArr(matchColRow, r)
                             findMatchArr = r
+                            If r = UBound(tempArr, 2) Then Exit Do
                             r += 1
                         Loop
                         Exit For
@@ -80,8 +81,9 @@ Module General
                         'get last match
                         r = i
                         findMatchArr = r
-                        Do Until matchElement <> tempArr(r, matchColRow) Or r = UBound(tempArr)
+                        Do Until matchElement <> tempArr(r, matchColRow)
                             findMatchArr = r
+                            If r = UBound(tempArr) Then Exit Do
                             r += 1
                         Loop
                         Exit For

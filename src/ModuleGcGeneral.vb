@@ -1237,7 +1237,7 @@ cont:
             End If
         Next
 
-        For i = 0 To 6
+        For i = 0 To 8
             row = General.findMatchArr(injuries, awayBullpen(i, 0), 0, 0, False)
             If row > 0 Then
                 numexceptions = numexceptions + 1

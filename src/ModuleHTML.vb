@@ -29,6 +29,7 @@ Module ModuleHTML
 
         ' Without simTime.txt, nothing more is read or written for this game.
         If Not fExists(thPath & "user\game_data\" & gameId2 & "\simTime.txt") Then
+            sw.Close()
             Exit Sub
         End If
         'Score matrix
@@ -534,6 +535,7 @@ Module ModuleHTML
 
         'Get bet history
         If Not fExists(thPath & "user\betHistory.txt") Then
+            sw.Close()
             Exit Sub
         Else
             importTextFile(thPath & "user\betHistory.txt", False)

@@ -200,7 +200,8 @@ Module ModuleSim
                             windArr = "Out to LF"
                         Case 8 : windArr = "" ' NO IMPACT
                     End Select
-                    ' A wind entry replaces all four temperature factors with one wind factor.
+                    ' A wind entry replaces the four temperature factors with the wind factors of
+                    ' each hit type (1B, 2B, 3B, HR tables of the same layout).
                     ' Direction 8 keeps the temperature factors.
                     If windArr <> "" Then
                         For c = 1 To UBound(weatherWind1B, 2) - 1
@@ -217,9 +218,9 @@ Module ModuleSim
                         Next c
                         cl = findMatchArr(weatherWind1B, windArr, 0, 0, False)
                         weatherPAdv = weatherWind1B(cl, windRow)
-                        weatherRAdv = weatherPAdv
-                        weatherAAdv = weatherPAdv
-                        weatherEAdv = weatherPAdv
+                        weatherRAdv = weatherWind2B(findMatchArr(weatherWind2B, windArr, 0, 0, False), windRow)
+                        weatherAAdv = weatherWind3B(findMatchArr(weatherWind3B, windArr, 0, 0, False), windRow)
+                        weatherEAdv = weatherWindHR(findMatchArr(weatherWindHR, windArr, 0, 0, False), windRow)
                     End If
                 Else
 noWeather:      weatherPAdv = 1
@@ -236,18 +237,19 @@ noWeather:      weatherPAdv = 1
             Dim umpHitAdv As Double = 1
             Dim umpRunAdv As Double = 1
             If umpireImpact Then
-                ' umpire.txt takes precedence, and customUmpire.txt is read only when it is
-                ' missing. An umpire not found in umpires leaves both factors at 1.
-                If fExists(thPath & "user\game_data\" & gameID & "\umpire.txt") Then
-                    importTextFile(thPath & "user\game_data\" & gameID & "\umpire.txt", False)
-                    cl = findMatchArr(umpires, dataArray(0, 0), 1, 0, False)
+                ' As on the screen, customUmpire.txt (an umpire id) takes precedence, and
+                ' umpire.txt (a name) is read only when it is missing. An umpire not found in
+                ' umpires leaves both factors at 1.
+                If fExists(thPath & "user\game_data\" & gameID & "\customUmpire.txt") Then
+                    importTextFile(thPath & "user\game_data\" & gameID & "\customUmpire.txt", False)
+                    cl = findMatchArr(umpires, dataArray(0, 0), 0, 0, False)
                     If cl > 0 Then
                         umpHitAdv = umpires(cl, 6)
                         umpRunAdv = umpires(cl, 7)
                     End If
                 Else
-                    If fExists(thPath & "user\game_data\" & gameID & "\customUmpire.txt") Then
-                        importTextFile(thPath & "user\game_data\" & gameID & "\customUmpire.txt", False)
+                    If fExists(thPath & "user\game_data\" & gameID & "\umpire.txt") Then
+                        importTextFile(thPath & "user\game_data\" & gameID & "\umpire.txt", False)
                         cl = findMatchArr(umpires, dataArray(0, 0), 1, 0, False)
                         If cl > 0 Then
                             umpHitAdv = umpires(cl, 6)

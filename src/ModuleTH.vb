@@ -46,6 +46,7 @@ Module ModuleTH
             If season <> 0 AndAlso dataArray(i, seasonCol) < season Then Exit For
             If season <> 0 AndAlso dataArray(i, seasonCol) <> season Then GoTo SkipRecord
             If gDate <> 0 AndAlso gDate < dataArray(i, gDateCol) Then GoTo SkipRecord
+            If trend <> 0 AndAlso trend > dataArray(i, gDateCol) Then GoTo SkipRecord
             ' With both regOnly and pOffsOnly set, every non-"S" row passes, and "S" rows still
             ' fall to the regOnly check. regOnly alone keeps only "R" rows; pOffsOnly alone drops
             ' "R" and "S" rows.
