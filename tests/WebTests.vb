@@ -1,0 +1,37 @@
+''' <summary>Refresh's three web pages (lineups, weather, umpire), read from the stand-in host.</summary>
+Public Class WebTests
+
+    ''' <summary>Runs on 2017-02-24 (faketime), the data set's day with two nya at chn games.</summary>
+    <Fact>
+    Public Sub RefreshPagesWriteTheDaysLineupsWeatherAndUmpire()
+        LoadDataSet()
+        ' A free port, so that a host already running here does not get in the way.
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Dim listener = StandInHost.Host.Start(port, DataSetFolder)
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & port)
+        Dim umpire, unknown As String
+        Try
+            lineupsWeb()
+            weatherWeb()
+            umpire = umpireWeb("2017-02-24-nyamlb-chnmlb-1")
+            unknown = umpireWeb("2017-02-24-nyamlb-bosmlb-1")
+        Finally
+            listener.Close()
+        End Try
+        ' The game's confirmed lineup in batting order; 100001 is posted under the site's own
+        ' spelling of his name (problem_names.txt).
+        Assert.Equal(Enumerable.Range(100001, 9).Select(Function(id) CStr(id)), File.ReadAllLines(thPath & "user\lineups\nya_42790.txt"))
+        Assert.Equal(9, File.ReadAllLines(thPath & "user\lineups\chn_42790.txt").Length)
+        ' The view's reader: a condition, a temperature and a wind arrow from the table's directions.
+        Dim shown = weather("2017-02-24-nyamlb-chnmlb-1")
+        Assert.NotEqual("", shown(1))
+        Assert.EndsWith(" F", shown(2))
+        Assert.Contains("arrow", shown(6))
+        Assert.True(findMatchArr(umpires, umpire, 1, 0, False) > 0 OrElse umpire = umpires(0, 1))
+        Assert.Equal("", unknown)
+    End Sub
+
+End Class
