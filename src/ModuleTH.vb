@@ -291,7 +291,6 @@ SkipRecord:
         ' BBprob, 11 IBBprob, 12 the SB-vs-CS ratio, 13 wOBA, 14 column 8 of the des file ("R"
         ' without one).
         Dim projProb(1, 14) As Object
-        Dim weights(5) As Double
         projProb(0, 10) = BBprob
         projProb(1, 10) = BBprob
         projProb(0, 11) = IBBprob
@@ -314,28 +313,144 @@ SkipRecord:
             projProb(1, 14) = "R"
         End If
         'win projection
-        weights(0) = Math.Min(CDbl(simSettingsW(1, 3)) * CDbl(steamProb(0) / simSettingsL(1, 3)), CDbl(simSettingsW(1, 3)))
-        ' Each source gets its configured maximum times its PA over the configured reference PA,
-        ' capped at that maximum. Example: maximum 0.3, reference 600 and 300 PA give 0.15. A
-        ' source with no data leaves steamProb empty, which converts to 0, so its weight is 0.
-        weights(1) = Math.Min(CDbl(simSettingsW(2, 3)) * CDbl(steamProb(1) / simSettingsL(2, 3)), CDbl(simSettingsW(2, 3)))
-        weights(3) = Math.Min(CDbl(simSettingsW(3, 3)) * CDbl(steamProb(3) / simSettingsL(3, 3)), CDbl(simSettingsW(3, 3)))
-        weights(4) = Math.Min(CDbl(simSettingsW(4, 3)) * CDbl(steamProb(4) / simSettingsL(4, 3)), CDbl(simSettingsW(4, 3)))
-        weights(5) = simSettingsW(5, 3)
-        ' Any shortfall goes to the projection when its PA exceed 85% of its reference. Otherwise
-        ' league average takes 1 minus the rest, so the weights always sum to 1.
-        If weights(0) + weights(1) + weights(3) + weights(4) + weights(5) < 1 AndAlso (steamProb(4) / simSettingsL(4, 3)) > 0.85 Then
-            weights(4) = 1 - (weights(0) + weights(1) + weights(3) + weights(5))
-        Else
-            weights(5) = 1 - (weights(0) + weights(1) + weights(3) + weights(4))
-        End If
         projProb(0, 0) = playerID
+        blendProbs(projProb, 0, probs, steamProb, 2, 3, simSettingsW, simSettingsL)
+        ' PA is 1 because the inputs are already per-PA probabilities; column 7 is HBP.
+        projProb(0, 13) = wOBA(projProb(0, 1), projProb(0, 2), projProb(0, 3), projProb(0, 4), projProb(0, 5), projProb(0, 7), 1)
+        'lose projection
+        projProb(1, 0) = playerID
+        blendProbs(projProb, 1, probs, steamProb, 1, 3, simSettingsW, simSettingsL)
+        projProb(1, 13) = wOBA(projProb(1, 1), projProb(1, 2), projProb(1, 3), projProb(1, 4), projProb(1, 5), projProb(1, 7), 1)
+
+        batProb = projProb
+    End Function
+
+    Function pitProb(playerID As Integer, pitcherType As String, parkFactors As Boolean, platoonSplits As Boolean, simSettingsW As Object, simSettingsL As Object)
+        ' batProb for a pitcher, from what he allowed to batters. probs has batProb's rows: 0 this
+        ' season up to gameDate, 1 all seasons vs right-handed batters, 2 vs left-handed batters
+        ' (both overall when platoonSplits is off), 3 this season from the trend date on, 4
+        ' projection, 5 league average. steamProb keeps the IP behind each row. "SP" takes column
+        ' 1 of the settings and leagueAvgProb row 0, anything else column 2 and row 1.
+        Dim probs(5, 7) As Object
+        Dim steamProb(5) As Object
+        Dim c As Integer = 2
+        Dim avgRow As Integer = 1
+        If pitcherType = "SP" Then
+            c = 1
+            avgRow = 0
+        End If
+        Dim sides As String() = {"", "vsR_", "vsL_", ""}
+        Dim pre As String
+        Dim calcCols As String()
+        Dim res As Object
+        For s = 0 To 3
+            ' The first eight names keep batProb's order, which gameStats' NL scaling relies on.
+            ' A platoon row gets the share of the IP that its PA are of all PA.
+            If platoonSplits = True Then pre = sides(s) Else pre = ""
+            calcCols = {pre & "h1B", pre & "h2B", pre & "h3B", pre & "HR", pre & "BB", pre & "IBB", pre & "HBP", pre & "SO", pre & "PA", "IP", "PA"}
+            If s = 0 Then
+                res = gameStats(playerID, "pit", calcCols, {"colNames"},, True,, Year(Date.FromOADate(gameDate)),, gameDate, True, parkFactors)
+            ElseIf s = 3 Then
+                res = gameStats(playerID, "pit", calcCols, {"colNames"},, True,, Year(Date.FromOADate(gameDate)),, gameDate, True, parkFactors, CInt(Today.ToOADate - 15), False)
+            Else
+                res = gameStats(playerID, "pit", calcCols, {"colNames"},, True,,,, gameDate, True, parkFactors,, False)
+            End If
+            If UBound(res, 2) > 0 Then
+                For i = 0 To 7
+                    probs(s, i) = res(0, i) / res(0, 8)
+                Next
+                steamProb(s) = res(0, 9) * res(0, 8) / res(0, 10)
+            End If
+        Next
+        ' Batters faced per appearance in this role (PITCHER_TYPE), all seasons, moved from the
+        ' league's toward the pitcher's own as his IP in the role near the history limit. It
+        ' reuses the imported rows, so it must run before the projection import.
+        Dim bfApp As Double = leagueAvgProb(avgRow, 9)
+        res = gameStats(playerID, "pit", {"PA", "IP"}, {"colNames"},, True,,, pitcherType, gameDate, True,,, False)
+        If UBound(res, 2) > 0 AndAlso res(0, 2) > 0 Then
+            Dim wLoad As Double = Math.Min(CDbl(res(0, 1)) / CDbl(simSettingsL(2, c)), 1)
+            bfApp = wLoad * res(0, 0) / res(0, 2) + (1 - wLoad) * bfApp
+        End If
+        ' The projection's columns are found by name: PA, H, HR, BB, SO and IP, with TEAM in
+        ' column 1 and PF_1B to PF_HR for the park adjustment. As in batProb, 100 PA or fewer are
+        ' ignored, H less HR is split 75.5/22/2.5 into 1B/2B/3B, and IBB and HBP are 0.
+        If fExists(thPath & "data\players\pitchers\projection\" & playerID & ".txt") Then
+            importTextFile(thPath & "data\players\pitchers\projection\" & playerID & ".txt", False)
+            Dim projStats As Object
+            projStats = dataArray
+            If parkFactors = True AndAlso dataArray(1, 1) <> "" Then projStats = applyParkFactors(projStats, True)
+            Dim projPA As Double = projStats(1, findMatchArr(projStats, "PA", 0, 0, True))
+            If projPA > 100 Then
+                Dim projH As Double = projStats(1, findMatchArr(projStats, "H", 0, 0, True))
+                Dim projHR As Double = projStats(1, findMatchArr(projStats, "HR", 0, 0, True))
+                probs(4, 0) = (projH - projHR) * 0.755 / projPA
+                probs(4, 1) = (projH - projHR) * 0.22 / projPA
+                probs(4, 2) = (projH - projHR) * 0.025 / projPA
+                probs(4, 3) = projHR / projPA
+                probs(4, 4) = projStats(1, findMatchArr(projStats, "BB", 0, 0, True)) / projPA
+                probs(4, 5) = 0
+                probs(4, 6) = 0
+                probs(4, 7) = projStats(1, findMatchArr(projStats, "SO", 0, 0, True)) / projPA
+                steamProb(4) = CDbl(projStats(1, findMatchArr(projStats, "IP", 0, 0, True)))
+            End If
+        End If
+        For ii = 0 To 7
+            probs(5, ii) = leagueAvgProb(avgRow, ii)
+        Next
+        steamProb(5) = 0
+        Dim hand As String = "R"
+        If fExists(thPath & "data\players\pitchers\des\" & playerID & ".txt") Then
+            importTextFile(thPath & "data\players\pitchers\des\" & playerID & ".txt", False)
+            hand = dataArray(1, 10)
+        End If
+        ' Row 0 is against right-handed batters and row 1 against left-handed ones. Columns: 0
+        ' player ID, 1-8 blended outcome probabilities per batter faced in probs column order, 9
+        ' the out in play (the remainder to 1), 10 expected batters faced per appearance in this
+        ' role (the same in both rows; the league's is leagueAvgProb col 9), 11 the share of this
+        ' row's outs in play that are double plays (leagueAvgProb col 10 of the role; the
+        ' game_stats files hold nothing pitcher-specific for it), 12 unused (0), 13 xERA, 14 the
+        ' throwing hand, column 10 of the des file ("R" without one).
+        Dim projProb(1, 14) As Object
+        For r = 0 To 1
+            projProb(r, 0) = playerID
+            blendProbs(projProb, r, probs, steamProb, 2 - r, c, simSettingsW, simSettingsL)
+            projProb(r, 10) = bfApp
+            projProb(r, 11) = leagueAvgProb(avgRow, 10)
+            projProb(r, 12) = 0
+            ' IP per batter faced is the outs (SO and out in play) over 3.
+            projProb(r, 13) = xERA(projProb(r, 4), projProb(r, 5), projProb(r, 7), projProb(r, 8), (projProb(r, 8) + projProb(r, 9)) / 3)
+            projProb(r, 14) = hand
+        Next
+        pitProb = projProb
+    End Function
+
+    Sub blendProbs(ByVal projProb As Object, ByVal row As Integer, ByVal probs As Object, ByVal steamProb As Object, ByVal skipRow As Integer, ByVal c As Integer, ByVal simSettingsW As Object, ByVal simSettingsL As Object)
+        ' Blends the six probs rows of batProb or pitProb into projProb(row, 1-9). c is the
+        ' settings column (1 starters, 2 relievers, 3 batters). The vs-right profile skips probs
+        ' row 2 and the vs-left one skips row 1; the platoon row kept takes its weight from
+        ' simSettings row 2 either way.
+        Dim weights(5) As Double
+        Dim hist As Integer = 3 - skipRow
+        ' Each source gets its configured maximum times its sample (PA for batters, IP for
+        ' pitchers) over the configured reference, capped at that maximum. Example: maximum 0.3,
+        ' reference 600 and 300 PA give 0.15. A source with no data leaves steamProb empty, which
+        ' converts to 0, so its weight is 0.
+        weights(0) = Math.Min(CDbl(simSettingsW(1, c)) * CDbl(steamProb(0) / simSettingsL(1, c)), CDbl(simSettingsW(1, c)))
+        weights(hist) = Math.Min(CDbl(simSettingsW(2, c)) * CDbl(steamProb(hist) / simSettingsL(2, c)), CDbl(simSettingsW(2, c)))
+        weights(3) = Math.Min(CDbl(simSettingsW(3, c)) * CDbl(steamProb(3) / simSettingsL(3, c)), CDbl(simSettingsW(3, c)))
+        weights(4) = Math.Min(CDbl(simSettingsW(4, c)) * CDbl(steamProb(4) / simSettingsL(4, c)), CDbl(simSettingsW(4, c)))
+        weights(5) = simSettingsW(5, c)
+        ' Any shortfall goes to the projection when its sample exceeds 85% of its reference.
+        ' Otherwise league average takes 1 minus the rest, so the weights always sum to 1.
+        If weights(0) + weights(hist) + weights(3) + weights(4) + weights(5) < 1 AndAlso (steamProb(4) / simSettingsL(4, c)) > 0.85 Then
+            weights(4) = 1 - (weights(0) + weights(hist) + weights(3) + weights(5))
+        Else
+            weights(5) = 1 - (weights(0) + weights(hist) + weights(3) + weights(4))
+        End If
         Dim samplVar As Double = 0.0
         Dim pVal As Double
         For i = 0 To 5
-            ' The vs-right profile skips row 2. The vs-left pass below skips row 1 instead but
-            ' takes its weight from simSettings row 2 too.
-            If i <> 2 Then
+            If i <> skipRow Then
                 For ii = 0 To 7
                     ' IBB is forced to 0 in the blend. NaN from a 0/0 rate counts as 0, and an
                     ' empty row converts to 0.
@@ -348,52 +463,16 @@ SkipRecord:
                             pVal = probs(i, ii)
                         End If
                     End If
-                    projProb(0, ii + 1) = projProb(0, ii + 1) + (pVal * weights(i))
+                    projProb(row, ii + 1) = projProb(row, ii + 1) + (pVal * weights(i))
                     ' At i = 5, the last source, projProb already holds the full blend. So
                     ' samplVar ends as the total of the eight outcome probabilities, and column 9
                     ' gets what is left.
-                    If i = 5 Then samplVar = samplVar + projProb(0, ii + 1)
+                    If i = 5 Then samplVar = samplVar + projProb(row, ii + 1)
                 Next
             End If
         Next
-        projProb(0, 9) = 1 - samplVar
-        ' PA is 1 because the inputs are already per-PA probabilities; column 7 is HBP.
-        projProb(0, 13) = wOBA(projProb(0, 1), projProb(0, 2), projProb(0, 3), projProb(0, 4), projProb(0, 5), projProb(0, 7), 1)
-        'lose projection
-        weights(0) = Math.Min(CDbl(simSettingsW(1, 3)) * CDbl(steamProb(0) / simSettingsL(1, 3)), CDbl(simSettingsW(1, 3)))
-        weights(2) = Math.Min(CDbl(simSettingsW(2, 3)) * CDbl(steamProb(2) / simSettingsL(2, 3)), CDbl(simSettingsW(2, 3)))
-        weights(3) = Math.Min(CDbl(simSettingsW(3, 3)) * CDbl(steamProb(3) / simSettingsL(3, 3)), CDbl(simSettingsW(3, 3)))
-        weights(4) = Math.Min(CDbl(simSettingsW(4, 3)) * CDbl(steamProb(4) / simSettingsL(4, 3)), CDbl(simSettingsW(4, 3)))
-        weights(5) = simSettingsW(5, 3)
-        If weights(0) + weights(2) + weights(3) + weights(4) + weights(5) < 1 AndAlso (steamProb(4) / simSettingsL(4, 3)) > 0.85 Then
-            weights(4) = 1 - (weights(0) + weights(2) + weights(3) + weights(5))
-        Else
-            weights(5) = 1 - (weights(0) + weights(2) + weights(3) + weights(4))
-        End If
-        projProb(1, 0) = playerID
-        samplVar = 0
-        For i = 0 To 5
-            If i <> 1 Then
-                For ii = 0 To 7
-                    If Double.IsNaN(probs(i, ii)) = True Then
-                        pVal = 0
-                    Else
-                        If ii = 5 Then 'IBB
-                            pVal = 0
-                        Else
-                            pVal = probs(i, ii)
-                        End If
-                    End If
-                    projProb(1, ii + 1) = projProb(1, ii + 1) + (pVal * weights(i))
-                    If i = 5 Then samplVar = samplVar + projProb(1, ii + 1)
-                Next
-            End If
-        Next
-        projProb(1, 9) = 1 - samplVar
-        projProb(1, 13) = wOBA(projProb(1, 1), projProb(1, 2), projProb(1, 3), projProb(1, 4), projProb(1, 5), projProb(1, 7), 1)
-
-        batProb = projProb
-    End Function
+        projProb(row, 9) = 1 - samplVar
+    End Sub
 
     Function xERA(ByVal hr As Double, ByVal bb As Double, ByVal hbp As Double, ByVal so As Double, ByVal ip As Double)
         ' Example: 20 HR, 50 BB+HBP and 150 SO over 180 IP give (260 + 150 - 300) / 180 + 3.147 =
