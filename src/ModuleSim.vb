@@ -289,4 +289,297 @@ noWeather:      weatherPAdv = 1
         ' Callers read the result by position.
         Return New Object() {possiblity, avgAgainstSP, avgAgainstRP, RunsVsP, awayPPitProb, awayPBatProb}
     End Function
+
+    ''' <summary>
+    ''' Plays the matchup nSims times, plate appearance by plate appearance, with the outcome
+    ''' tables of the two simProb calls, and returns {score matrix, away batting, home batting,
+    ''' away pitching, home pitching}. Every pair of arguments is (away team's, home team's).
+    ''' </summary>
+    Function simAlgo(ByVal probAway As Object, ByVal probHome As Object, ByVal sbCsAway As Object, ByVal sbCsHome As Object, ByVal workAway As Object, ByVal workHome As Object, ByVal pit11Away As Object, ByVal pit11Home As Object, ByVal pitAway As Object, ByVal pitHome As Object, ByVal batAway As Object, ByVal batHome As Object, ByVal simDate As Integer, ByVal league As String, ByVal extraInnings As Boolean, ByVal nSims As Integer, ByVal unknownSwitch As Boolean, ByVal pOutAdvance As Double, ByVal pExtraBase As Double, ByVal mainForm As Boolean, ByVal simGameType As String)
+        ' Team t is 0 away, 1 home; team t bats with table t against the staff of team 1 - t.
+        ' Table rows are batter slot + 10 * pitcher row (0 starter, 1-9 bullpen slots 0-8), columns
+        ' 0-8 the chances of 1B, 2B, 3B, HR, BB, IBB, HBP, SO and out in play, 9 and 10 the
+        ' runner's steal and caught-stealing chances per time on first.
+        ' workAway/workHome (pitProb column 10) are the batters each pitcher row is expected to
+        ' face in one appearance; an appearance lasts a draw between 75% and 125% of that.
+        ' Not used: sbCs* (the SB/CS ratio, which columns 9 and 10 already carry), pit11* (pitProb
+        ' column 11, a second pitcher value with no agreed meaning yet), simDate, and
+        ' unknownSwitch, which every caller passes as False.
+        ' pOutAdvance: chance that an out in play with fewer than two outs moves every runner up
+        ' a base (sacrifice fly, ground out to the right side). pExtraBase: chance that a runner
+        ' takes an extra base on a hit (from second home or from first to third on a single, from
+        ' first home on a double).
+        Const pDoublePlay As Double = 0.2 ' an out in play with a runner on first and < 2 outs
+        Dim prob(1, 99, 10) As Double, work(1, 9) As Double
+        Dim bat(1, 8, 14) As Double, pit(1, 9, 14) As Double ' totals, laid out as the output
+        Dim scoreMatrix(20, 20) As Integer
+        Dim bats() As Object = {batAway, batHome}
+        Dim pits() As Object = {pitAway, pitHome}
+        Dim pitcherSlot() As Integer = {-1, -1}
+        Dim rnd As New Random()
+        Dim t, p, r, c, g, k, s, b, row, outs, outsBefore, inning, lead As Integer
+        Dim score(1), nextSlot(1), cur(1), faced(1), bases(3) As Integer
+        Dim limit(1), u As Double
+        Dim used(1, 9), firstPA, rbi As Boolean
+        Dim sc As New List(Of Integer) ' slots that score on the play, lead runner first
+        Dim bar As Panel = If(mainForm, FormMain.PanelSim3, FormMultiGameSim.PanelSim3)
+        Dim barWidth As Integer = If(mainForm, FormMain.PanelSim2.Width, FormMultiGameSim.PanelSim2.Width)
+
+        For r = 0 To 99
+            For c = 0 To 10
+                prob(0, r, c) = CDbl(probAway(r, c))
+                prob(1, r, c) = CDbl(probHome(r, c))
+            Next c
+        Next r
+        For r = 0 To 9
+            work(0, r) = CDbl(workAway(r))
+            work(1, r) = CDbl(workHome(r))
+        Next r
+        ' In an NL park outside spring games the pitcher bats in his own lineup slot, or in slot
+        ' 8 when he is not in the lineup, as the callers told simProb. After he leaves, a pinch
+        ' hitter (table slot 9, the league-average batter) takes that slot.
+        If league = "NL" AndAlso simGameType <> "S" Then
+            For t = 0 To 1
+                pitcherSlot(t) = 8
+                For s = 1 To 7
+                    If CStr(bats(t)(s, 0)) = CStr(pits(t)(0, 0)) Then pitcherSlot(t) = s
+                Next s
+            Next t
+        End If
+
+        For g = 1 To nSims
+            For t = 0 To 1
+                score(t) = 0
+                nextSlot(t) = 0
+                cur(t) = 0
+                faced(t) = 0
+                limit(t) = work(t, 0) * (0.75 + 0.5 * rnd.NextDouble())
+                For r = 1 To 9
+                    used(t, r) = False
+                Next r
+            Next t
+            inning = 1
+            Do
+                For t = 0 To 1
+                    p = 1 - t
+                    ' The bottom half is not played when the home side leads after the top.
+                    If t = 1 AndAlso inning >= 9 AndAlso score(1) > score(0) Then Exit For
+                    outs = 0
+                    bases(1) = -1 : bases(2) = -1 : bases(3) = -1
+                    firstPA = True
+                    Do While outs < 3
+                        ' A pitcher leaves once he has faced his batters; from the 9th on, the
+                        ' closer (row 8) starts a half-inning that his side leads by 1 to 3 runs.
+                        lead = score(p) - score(t)
+                        r = -1
+                        If faced(p) >= limit(p) Then r = nextReliever(used, p, inning, lead)
+                        If firstPA AndAlso inning >= 9 AndAlso lead >= 1 AndAlso lead <= 3 AndAlso Not used(p, 8) Then r = 8
+                        If r > 0 Then
+                            cur(p) = r
+                            used(p, r) = True
+                            faced(p) = 0
+                            limit(p) = work(p, r) * (0.75 + 0.5 * rnd.NextDouble())
+                        End If
+                        firstPA = False
+                        s = nextSlot(t)
+                        nextSlot(t) = (s + 1) Mod 9
+                        b = If(s = pitcherSlot(t) AndAlso cur(t) <> 0, 9, s)
+                        row = b + 10 * cur(p)
+                        ' One uniform draw against the cumulative chances of columns 0-8.
+                        u = rnd.NextDouble()
+                        k = 0
+                        Do While k < 8 AndAlso u >= prob(t, row, k)
+                            u -= prob(t, row, k)
+                            k += 1
+                        Loop
+                        sc.Clear()
+                        rbi = True
+                        outsBefore = outs
+                        Select Case k
+                            Case 0 ' single: every runner moves up one, some take one more
+                                advanceRunners(bases, 1, sc)
+                                If bases(3) >= 0 AndAlso rnd.NextDouble() < pExtraBase Then
+                                    sc.Add(bases(3))
+                                    bases(3) = -1
+                                End If
+                                If bases(2) >= 0 AndAlso bases(3) < 0 AndAlso rnd.NextDouble() < pExtraBase Then
+                                    bases(3) = bases(2)
+                                    bases(2) = -1
+                                End If
+                                bases(1) = s
+                            Case 1 ' double
+                                advanceRunners(bases, 2, sc)
+                                If bases(3) >= 0 AndAlso rnd.NextDouble() < pExtraBase Then
+                                    sc.Add(bases(3))
+                                    bases(3) = -1
+                                End If
+                                bases(2) = s
+                            Case 2 ' triple
+                                advanceRunners(bases, 3, sc)
+                                bases(3) = s
+                            Case 3 ' home run
+                                advanceRunners(bases, 3, sc)
+                                sc.Add(s)
+                            Case 4, 5, 6 ' BB, IBB, HBP: only forced runners move
+                                If bases(1) >= 0 Then
+                                    If bases(2) >= 0 Then
+                                        If bases(3) >= 0 Then sc.Add(bases(3))
+                                        bases(3) = bases(2)
+                                    End If
+                                    bases(2) = bases(1)
+                                End If
+                                bases(1) = s
+                            Case 7 ' strikeout
+                                outs += 1
+                            Case 8 ' out in play
+                                outs += 1
+                                If outs < 3 Then
+                                    If bases(1) >= 0 AndAlso rnd.NextDouble() < pDoublePlay Then
+                                        outs += 1
+                                        bases(1) = -1
+                                        rbi = False
+                                        If outs < 3 Then advanceRunners(bases, 1, sc)
+                                    ElseIf rnd.NextDouble() < pOutAdvance Then
+                                        advanceRunners(bases, 1, sc)
+                                    End If
+                                End If
+                        End Select
+                        ' A game-ending hit other than a home run scores only the winning run.
+                        If t = 1 AndAlso inning >= 9 AndAlso k <> 3 AndAlso score(1) + sc.Count > score(0) + 1 Then
+                            sc.RemoveRange(score(0) + 1 - score(1), sc.Count - (score(0) + 1 - score(1)))
+                        End If
+                        score(t) += sc.Count
+                        For Each r In sc
+                            bat(t, r, 10) += 1
+                        Next
+                        bat(t, s, k + 1) += 1
+                        bat(t, s, 11) += 1
+                        If rbi Then bat(t, s, 13) += sc.Count
+                        pit(p, cur(p), k + 1) += 1
+                        pit(p, cur(p), 11) += 1
+                        pit(p, cur(p), 13) += sc.Count
+                        If k <= 3 Then
+                            bat(t, s, 12) += 1
+                            pit(p, cur(p), 12) += 1
+                        End If
+                        pit(p, cur(p), 10) += outs - outsBefore ' outs now, innings at the end
+                        faced(p) += 1
+                        If t = 1 AndAlso inning >= 9 AndAlso score(1) > score(0) Then Exit Do
+                        ' A batter who reached first with second open tries once to steal.
+                        If outs < 3 AndAlso bases(1) = s AndAlso bases(2) < 0 Then
+                            u = rnd.NextDouble()
+                            If u < prob(t, b, 9) Then
+                                bases(2) = s
+                                bases(1) = -1
+                            ElseIf u < prob(t, b, 9) + prob(t, b, 10) Then
+                                bases(1) = -1
+                                outs += 1
+                                pit(p, cur(p), 10) += 1
+                            End If
+                        End If
+                    Loop
+                Next t
+                ' Extra innings only where the game type calls for them; otherwise a tie stands.
+                If inning >= 9 AndAlso (score(0) <> score(1) OrElse Not extraInnings) Then Exit Do
+                inning += 1
+            Loop
+            ' Scores above 20 count in the last row or column.
+            scoreMatrix(Math.Min(score(0), 20), Math.Min(score(1), 20)) += 1
+            If g Mod Math.Max(1, nSims \ 100) = 0 OrElse g = nSims Then
+                bar.Width = CInt(barWidth * g / nSims)
+                Application.DoEvents()
+            End If
+        Next g
+
+        ' Per-game averages, written with a dot under any culture.
+        Dim result(4) As Object
+        Dim n As Integer
+        Dim ab As Double
+        result(0) = scoreMatrix
+        For t = 0 To 1
+            Dim batOut(9, 14) As Object
+            Dim batHead() As String = {"BATTERS", "1B", "2B", "3B", "HR", "BB", "IBB", "HBP", "SO", "OUT", "R", "PA", "H", "RBI", "OPS"}
+            For c = 0 To 14
+                batOut(0, c) = batHead(c)
+            Next c
+            For s = 0 To 8
+                batOut(s + 1, 0) = simName(If(s = pitcherSlot(t), allPitchers, allBatters), bats(t)(s, 0))
+                For c = 1 To 13
+                    batOut(s + 1, c) = simNumber(bat(t, s, c) / nSims)
+                Next c
+                ab = bat(t, s, 11) - bat(t, s, 5) - bat(t, s, 6) - bat(t, s, 7)
+                batOut(s + 1, 14) = simNumber(If(ab > 0, ModuleTH.OPS(ab, bat(t, s, 12), bat(t, s, 5) + bat(t, s, 6), bat(t, s, 7), bat(t, s, 1) + 2 * bat(t, s, 2) + 3 * bat(t, s, 3) + 4 * bat(t, s, 4), 0), 0))
+            Next s
+            result(1 + t) = batOut
+            ' The starter, then the relievers who faced a batter.
+            n = 1
+            For r = 1 To 9
+                If pit(t, r, 11) > 0 Then n += 1
+            Next r
+            Dim pitOut(n, 14) As Object
+            Dim pitHead() As String = {"PITCHERS", "1B", "2B", "3B", "HR", "BB", "IBB", "HBP", "SO", "OUT", "IP", "BF", "H", "R", "FIP"}
+            For c = 0 To 14
+                pitOut(0, c) = pitHead(c)
+            Next c
+            n = 0
+            For r = 0 To 9
+                If r = 0 OrElse pit(t, r, 11) > 0 Then
+                    n += 1
+                    pitOut(n, 0) = simName(allPitchers, pits(t)(r, 0))
+                    For c = 1 To 13
+                        pitOut(n, c) = simNumber(pit(t, r, c) / nSims / If(c = 10, 3, 1))
+                    Next c
+                    pitOut(n, 14) = simNumber(If(pit(t, r, 10) > 0, ModuleTH.xERA(pit(t, r, 4), pit(t, r, 5) + pit(t, r, 6), pit(t, r, 7), pit(t, r, 8), pit(t, r, 10) / 3), 0))
+                End If
+            Next r
+            result(3 + t) = pitOut
+        Next t
+        Return result
+    End Function
+
+    ''' <summary>Moves every runner up n bases; those who pass home are added to scored.</summary>
+    Private Sub advanceRunners(ByVal bases() As Integer, ByVal n As Integer, ByVal scored As List(Of Integer))
+        Dim bs As Integer
+        For bs = 3 To 1 Step -1
+            If bases(bs) >= 0 Then
+                If bs + n > 3 Then scored.Add(bases(bs)) Else bases(bs + n) = bases(bs)
+                bases(bs) = -1
+            End If
+        Next bs
+    End Sub
+
+    ''' <summary>
+    ''' The next bullpen row for team p, or -1 when all have pitched: middle relievers (rows
+    ''' 2-5) and the long man (row 1) before the 7th, the set-up men (rows 6-7) from the 7th, the
+    ''' closer (row 8) first in a save situation, the generic arm (row 9) late.
+    ''' </summary>
+    Private Function nextReliever(ByVal used As Boolean(,), ByVal p As Integer, ByVal inning As Integer, ByVal lead As Integer) As Integer
+        Dim order() As Integer
+        If inning >= 9 AndAlso lead >= 1 AndAlso lead <= 3 Then
+            order = {8, 6, 7, 2, 3, 4, 5, 1, 9}
+        ElseIf inning >= 7 Then
+            order = {6, 7, 2, 3, 4, 5, 1, 9, 8}
+        Else
+            order = {2, 3, 4, 5, 1, 6, 7, 9, 8}
+        End If
+        For Each r As Integer In order
+            If Not used(p, r) Then Return r
+        Next
+        Return -1
+    End Function
+
+    ''' <summary>Short name of a player (allBatters/allPitchers column 3), without commas.</summary>
+    Private Function simName(ByVal names As Object, ByVal id As Object) As String
+        Dim r As Integer = findMatchArr(names, CStr(id), 0, 0, False)
+        If r = 0 Then r = findMatchArr(names, "999999", 0, 0, False)
+        Return Replace(CStr(names(r, 3)), ",", "")
+    End Function
+
+    ''' <summary>
+    ''' A number as text with a dot and three decimals, which importTextFile reads back as a
+    ''' Double under any culture.
+    ''' </summary>
+    Private Function simNumber(ByVal value As Double) As String
+        Return value.ToString("0.000", Globalization.CultureInfo.InvariantCulture)
+    End Function
 End Module
