@@ -295,22 +295,25 @@ noWeather:      weatherPAdv = 1
     ''' tables of the two simProb calls, and returns {score matrix, away batting, home batting,
     ''' away pitching, home pitching}. Every pair of arguments is (away team's, home team's).
     ''' </summary>
-    Function simAlgo(ByVal probAway As Object, ByVal probHome As Object, ByVal sbCsAway As Object, ByVal sbCsHome As Object, ByVal workAway As Object, ByVal workHome As Object, ByVal pit11Away As Object, ByVal pit11Home As Object, ByVal pitAway As Object, ByVal pitHome As Object, ByVal batAway As Object, ByVal batHome As Object, ByVal simDate As Integer, ByVal league As String, ByVal extraInnings As Boolean, ByVal nSims As Integer, ByVal unknownSwitch As Boolean, ByVal pOutAdvance As Double, ByVal pExtraBase As Double, ByVal mainForm As Boolean, ByVal simGameType As String)
+    Function simAlgo(ByVal probAway As Object, ByVal probHome As Object, ByVal sbCsAway As Object, ByVal sbCsHome As Object, ByVal workAway As Object, ByVal workHome As Object, ByVal dpAway As Object, ByVal dpHome As Object, ByVal pitAway As Object, ByVal pitHome As Object, ByVal batAway As Object, ByVal batHome As Object, ByVal simDate As Integer, ByVal league As String, ByVal extraInnings As Boolean, ByVal nSims As Integer, ByVal unknownSwitch As Boolean, ByVal pOutAdvance As Double, ByVal pExtraBase As Double, ByVal mainForm As Boolean, ByVal simGameType As String)
         ' Team t is 0 away, 1 home; team t bats with table t against the staff of team 1 - t.
         ' Table rows are batter slot + 10 * pitcher row (0 starter, 1-9 bullpen slots 0-8), columns
         ' 0-8 the chances of 1B, 2B, 3B, HR, BB, IBB, HBP, SO and out in play, 9 and 10 the
         ' runner's steal and caught-stealing chances per time on first.
         ' workAway/workHome (pitProb column 10) are the batters each pitcher row is expected to
         ' face in one appearance; an appearance lasts a draw between 75% and 125% of that.
-        ' Not used: sbCs* (the SB/CS ratio, which columns 9 and 10 already carry), pit11* (pitProb
-        ' column 11, a second pitcher value with no agreed meaning yet), simDate, and
-        ' unknownSwitch, which every caller passes as False.
+        ' dpAway/dpHome (pitProb column 11, [r] vs right-handed, [r + 10] vs left-handed batters)
+        ' are the shares of a pitcher's outs in play that are double plays. Not used: sbCs* (the
+        ' SB/CS ratio, which columns 9 and 10 already carry), simDate, and unknownSwitch, which
+        ' every caller passes as False.
         ' pOutAdvance: chance that an out in play with fewer than two outs moves every runner up
         ' a base (sacrifice fly, ground out to the right side). pExtraBase: chance that a runner
         ' takes an extra base on a hit (from second home or from first to third on a single, from
         ' first home on a double).
-        Const pDoublePlay As Double = 0.2 ' an out in play with a runner on first and < 2 outs
-        Dim prob(1, 99, 10) As Double, work(1, 9) As Double
+        ' About one out in play in five comes with a runner on first and fewer than two outs, the
+        ' only time a double play can happen, so there its chance is the share over 0.2.
+        Const dpChances As Double = 0.2
+        Dim prob(1, 99, 10) As Double, work(1, 9) As Double, dp(1, 19) As Double
         Dim bat(1, 8, 14) As Double, pit(1, 9, 14) As Double ' totals, laid out as the output
         Dim scoreMatrix(20, 20) As Integer
         Dim bats() As Object = {batAway, batHome}
@@ -320,7 +323,7 @@ noWeather:      weatherPAdv = 1
         Dim t, p, r, c, g, k, s, b, row, outs, outsBefore, inning, lead As Integer
         Dim score(1), nextSlot(1), cur(1), faced(1), bases(3) As Integer
         Dim limit(1), u As Double
-        Dim used(1, 9), firstPA, rbi As Boolean
+        Dim used(1, 9), firstPA, rbi, lefty As Boolean
         Dim sc As New List(Of Integer) ' slots that score on the play, lead runner first
         Dim bar As Panel = If(mainForm, FormMain.PanelSim3, FormMultiGameSim.PanelSim3)
         Dim barWidth As Integer = If(mainForm, FormMain.PanelSim2.Width, FormMultiGameSim.PanelSim2.Width)
@@ -334,6 +337,10 @@ noWeather:      weatherPAdv = 1
         For r = 0 To 9
             work(0, r) = CDbl(workAway(r))
             work(1, r) = CDbl(workHome(r))
+        Next r
+        For r = 0 To 19
+            dp(0, r) = CDbl(dpAway(r))
+            dp(1, r) = CDbl(dpHome(r))
         Next r
         ' In an NL park outside spring games the pitcher bats in his own lineup slot, or in slot
         ' 8 when he is not in the lineup, as the callers told simProb. After he leaves, a pinch
@@ -433,8 +440,10 @@ noWeather:      weatherPAdv = 1
                                 outs += 1
                             Case 8 ' out in play
                                 outs += 1
+                                ' A switch hitter bats left against a right-hander.
+                                lefty = bats(t)(b, 14) = "L" OrElse (bats(t)(b, 14) = "S" AndAlso pits(p)(cur(p), 14) <> "L")
                                 If outs < 3 Then
-                                    If bases(1) >= 0 AndAlso rnd.NextDouble() < pDoublePlay Then
+                                    If bases(1) >= 0 AndAlso rnd.NextDouble() < dp(p, cur(p) + If(lefty, 10, 0)) / dpChances Then
                                         outs += 1
                                         bases(1) = -1
                                         rbi = False

@@ -31,11 +31,16 @@ Public Class SimAlgoTests
         allPitchers = New Object(,) {{"999999", "MLB pitcher", "MLB pitcher", "MLB pitcher"}, {"110001", "Noble| Carl", "Carl Noble", "C. Noble"}}
         ' Expected batters faced per appearance (pitProb column 10): starter, then bullpen rows.
         Dim work() As Object = {25.0, 4.5, 4.5, 4.5, 4.5, 4.5, 4.5, 4.5, 4.5, 4.5}
+        ' Share of outs in play that are double plays (pitProb column 11), per pitcher and split.
+        Dim dp(19) As Object
+        For r = 0 To 19
+            dp(r) = 0.044
+        Next
         Dim awayStaff = Players({110001, 999999, 110002, 110003, 110004, 110005, 110006, 110007, 110008, 999999})
         Dim homeStaff = Players({210001, 999999, 210002, 210003, 210004, 210005, 210006, 210007, 210008, 999999})
         Dim awayBatters = Players({100001, 100002, 100003, 100004, 100005, 100006, 100007, 100008, 100009, 999999})
         Dim homeBatters = Players({200001, 200002, 200003, 200004, 200005, 200006, 200007, 200008, 200009, 999999})
-        Return simAlgo(LeagueTable(), LeagueTable(), New Object(9) {}, New Object(9) {}, work, work, New Object(19) {}, New Object(19) {},
+        Return simAlgo(LeagueTable(), LeagueTable(), New Object(9) {}, New Object(9) {}, work, work, dp, dp,
                        awayStaff, homeStaff, awayBatters, homeBatters, 42790, "AL", extraInnings, games, False, 0.5, 0.5, False, "R")
     End Function
 
