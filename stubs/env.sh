@@ -13,7 +13,7 @@ if [ ! -e "$TZDIR/Eastern Standard Time" ]; then
 fi
 export TZDIR
 
-if [ -z "$DISPLAY" ]; then
+if [ -z "${DISPLAY:-}" ]; then
     n=10
     while [ -e "/tmp/.X$n-lock" ] || [ -e "/tmp/.X11-unix/X$n" ]; do n=$((n + 1)); done
     Xvfb ":$n" -screen 0 1600x1000x24 >/dev/null 2>&1 &

@@ -9,6 +9,7 @@ if ! command -v mono >/dev/null || ! command -v Xvfb >/dev/null || ! command -v 
 fi
 dotnet build tests/TheHandicapper.Tests.vbproj -v q -nologo
 source stubs/env.sh
+trap 'if [ -n "${TH_XVFB_PID:-}" ]; then kill "$TH_XVFB_PID"; fi' EXIT
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 out=$(mktemp)
 faketime -f '@2017-02-24 12:00:00' mono "$runner" tests/bin/Debug/net48/TheHandicapper.Tests.dll -noshadow -parallel none | tee "$out" || true
