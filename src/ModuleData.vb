@@ -6,6 +6,8 @@ Module ModuleData
 
     Public Sub dataUpdate(showProgress As Boolean, selForm As String)
 
+        dlProgress = 0
+        dlCancel = False
         WC.DownloadFileAsync(New System.Uri("http://www.datahost.example/uploads/th4_data_pictures.zip"), thPath & "temp\th4_data_pictures.zip")
 
         While FormIni2.ProgressBarIni.Value <> 100
