@@ -41,12 +41,12 @@ Public Class DataSetTests
 
         Dim folder = NewFilesFolder()
         File.Delete(Path.Combine(folder, "data", "umpires.txt"))
-        Dim runner As New ProcessStartInfo(Process.GetCurrentProcess().MainModule.FileName,
+        Dim runner As New ProcessStartInfo(Diagnostics.Process.GetCurrentProcess().MainModule.FileName,
                                            """" & Environment.GetCommandLineArgs()(0) & """ """ & New Uri(GetType(DataSetTests).Assembly.CodeBase).LocalPath &
                                            """ -method " & GetType(DataSetTests).FullName & ".MissingTableStopsStart") With {
                                            .UseShellExecute = False, .RedirectStandardOutput = True}
         runner.EnvironmentVariables("TH_TEST_FILES") = folder
-        Using child = Process.Start(runner)
+        Using child = Diagnostics.Process.Start(runner)
             child.StandardOutput.ReadToEndAsync()
             If Not child.WaitForExit(120000) Then child.Kill()
         End Using
