@@ -26,4 +26,38 @@ Public Module TestSupport
         Return folder
     End Function
 
+    ''' <summary>
+    ''' Loads the data set and opens a fresh main form on it, as Proceed does: FormMain_Load lists
+    ''' the day's games and selects the first one.
+    ''' </summary>
+    Public Function OpenMainForm() As FormMain
+        LoadDataSet()
+        If TheHandicapper.My.MyProject.Forms.FormMain.Visible Then TheHandicapper.My.MyProject.Forms.FormMain.Dispose()
+        gameID = ""
+        formMainLoaded = True
+        Dim main = TheHandicapper.My.MyProject.Forms.FormMain
+        main.Show()
+        Return main
+    End Function
+
+    ''' <summary>Texts of the message boxes answered since AnswerBoxes was last called.</summary>
+    Public ReadOnly BoxTexts As New List(Of String)
+
+    ''' <summary>
+    ''' Until the returned timer is stopped, answers every message box the program shows (OK/Yes,
+    ''' or Cancel/No) and notes its text.
+    ''' </summary>
+    Public Function AnswerBoxes(yes As Boolean) As Windows.Forms.Timer
+        BoxTexts.Clear()
+        Dim answer As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler answer.Tick, Sub()
+                                    For Each box In Windows.Forms.Application.OpenForms.OfType(Of FormMsgBox)().Where(Function(b) b.Visible).ToList()
+                                        BoxTexts.Add(box.LabelText.Text)
+                                        If yes Then box.ButtonOk.PerformClick() Else box.ButtonCancel.PerformClick()
+                                    Next
+                                End Sub
+        answer.Start()
+        Return answer
+    End Function
+
 End Module
