@@ -4,7 +4,9 @@ Public Class WebTests
     ''' <summary>Runs on 2017-02-24 (faketime), the data set's day with two nya at chn games.</summary>
     <Fact>
     Public Sub RefreshPagesWriteTheDaysLineupsWeatherAndUmpire()
-        LoadDataSet()
+        Dim main = OpenMainForm()
+        ' Start-up makes the user folders.
+        Directory.CreateDirectory(Path.Combine(thPath.TrimEnd("\"c), "user", "lineups"))
         ' A free port, so that a host already running here does not get in the way.
         Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         probe.Start()
@@ -21,10 +23,11 @@ Public Class WebTests
         Finally
             listener.Close()
         End Try
-        ' The game's confirmed lineup in batting order; 100001 is posted under the site's own
-        ' spelling of his name (problem_names.txt).
-        Assert.Equal(Enumerable.Range(100001, 9).Select(Function(id) CStr(id)), File.ReadAllLines(thPath & "user\lineups\nya_42790.txt"))
-        Assert.Equal(9, File.ReadAllLines(thPath & "user\lineups\chn_42790.txt").Length)
+        ' The day's second game has no confirmed lineups in the data set, so the view takes the
+        ' posted ones (the game's confirmed order, not nya_vsL's); 100001 is posted under the
+        ' site's own spelling of his name (problem_names.txt).
+        main.ComboBoxSchedule.SelectedIndex = 1
+        Assert.Equal(Enumerable.Range(100001, 9).Select(Function(id) CStr(id)), Enumerable.Range(0, 9).Select(Function(d) CStr(awayLineup(d, 0))))
         ' The view's reader: a condition, a temperature and a wind arrow from the table's directions.
         Dim shown = weather("2017-02-24-nyamlb-chnmlb-1")
         Assert.NotEqual("", shown(1))
