@@ -60,4 +60,9 @@ Public Module TestSupport
         Return answer
     End Function
 
+    ''' <summary>Clicks a control as the user does (labels and picture boxes have no PerformClick).</summary>
+    Public Sub Click(control As Windows.Forms.Control)
+        GetType(Windows.Forms.Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+    End Sub
+
 End Module
