@@ -591,10 +591,10 @@ cont:
                 .LabelMlProbAway2.Text = Format(pAway, "0%")
             End If
 
-            If fExists(thPath & "user\game_data\" & gameID & "\pinML.txt") Then
-                importTextFile(thPath & "user\game_data\" & gameID & "\pinML.txt", False)
+            If fExists(thPath & "user\game_data\" & gameID & "\pinMl.txt") Then
+                importTextFile(thPath & "user\game_data\" & gameID & "\pinMl.txt", False)
                 If CStr(dataArray(UBound(dataArray), 1)) <> "" Then
-                    ' pinML column 1 holds away odds and column 2 home odds, in US format. A
+                    ' pinMl column 1 holds away odds and column 2 home odds, in US format. A
                     ' positive US number gets an explicit "+"; in the other format the UsToEur
                     ' value is shown to three decimals.
                     If oddsFormat = "US" Then
@@ -610,8 +610,8 @@ cont:
             End If
 
             If pAway > 0 Then
-                If fExists(thPath & "user\game_data\" & gameID & "\pinML.txt") Then
-                    importTextFile(thPath & "user\game_data\" & gameID & "\pinML.txt", False)
+                If fExists(thPath & "user\game_data\" & gameID & "\pinMl.txt") Then
+                    importTextFile(thPath & "user\game_data\" & gameID & "\pinMl.txt", False)
                     If CStr(dataArray(UBound(dataArray), 1)) <> "" Then
                         ' Dividing by 1/p is the same as multiplying the UsToEur result by the
                         ' model probability, and a value above 1 means positive expected value.
@@ -646,7 +646,6 @@ cont:
                 .LabelMlProbHome2.Text = Format(pHome, "0%")
             End If
 
-            ' Windows file names ignore case, so pinMl.txt and pinML.txt are the same file.
             If fExists(thPath & "user\game_data\" & gameID & "\pinMl.txt") Then
                 importTextFile(thPath & "user\game_data\" & gameID & "\pinMl.txt", False)
                 If CStr(dataArray(UBound(dataArray), 2)) <> "" Then

@@ -169,10 +169,10 @@ Module ModulePinnacle
                             ' Key format is date-away-home-N, e.g. 2017-04-01-Amlb-Bmlb-1 for the
                             ' first game between those teams that day.
                             strFixtures = Year(dt) & "-" & Format(Month(dt), "00") & "-" & Format(Microsoft.VisualBasic.DateAndTime.Day(dt), "00") & "-" & s3 & "-" & s2
-                            i7 = findMatchArr(arrFix, strFixtures, 1, 0, False)
+                            i7 = findMatchArr(arrFix, strFixtures & "-1", 1, 0, False)
                             ' Row 0 is checked directly because a lookup result of 0 is treated as
                             ' no match. A repeat pairing on the same day gets the -2 suffix.
-                            If i7 > 0 Or arrFix(0, 1) = strFixtures Then
+                            If i7 > 0 Or arrFix(0, 1) = strFixtures & "-1" Then
                                 strFixtures = strFixtures & "-2"
                             Else
                                 strFixtures = strFixtures & "-1"

@@ -5,13 +5,7 @@ Public Class BookmakerTests
     <Fact>
     Public Sub LoginThenABetWithinTheLimitsReducesTheBalance()
         LoadDataSet()
-        ' A free port, so that a host already running here does not get in the way.
-        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        probe.Start()
-        Dim port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
-        probe.Stop()
-        Dim listener = StandInHost.Host.Start(port, DataSetFolder)
-        Environment.SetEnvironmentVariable("TH_API_PROXY", "http://127.0.0.1:" & port)
+        Dim listener = StartHost()
         Try
             pinUserId = "thuser"
             pinPassword = "wrong"
@@ -24,6 +18,8 @@ Public Class BookmakerTests
 
             Dim fixtures = pinnacleGetFixtures()
             Assert.Equal("2017-02-24-nyamlb-chnmlb-1", fixtures(0, 1))
+            ' The second game of a doubleheader gets its own key.
+            Assert.Equal("2017-02-24-nyamlb-chnmlb-2", fixtures(1, 1))
             Dim odds = pinnacleGetOdds()
             ' The line repeats the odds' price for the away moneyline (TEAM1).
             Dim line = pinnacleGetLineId(3, 246, fixtures(0, 0), "Moneyline", "TEAM1")
@@ -38,6 +34,29 @@ Public Class BookmakerTests
             listener.Close()
             Environment.SetEnvironmentVariable("TH_API_PROXY", Nothing)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub RefreshWhileLoggedInShowsEachGamesOdds()
+        Dim main = OpenMainForm()
+        Directory.CreateDirectory(Path.Combine(thPath.TrimEnd("\"c), "user", "lineups"))
+        Dim listener = StartHost()
+        Try
+            pinUserId = "thuser"
+            pinPassword = "thpass"
+            pinnacleLogin()
+            pinLastUpdate = 0
+            Click(main.LabelRefresh)
+        Finally
+            listener.Close()
+            Environment.SetEnvironmentVariable("TH_API_PROXY", Nothing)
+        End Try
+        Dim games = Path.Combine(thPath.TrimEnd("\"c), "user", "game_data")
+        Assert.NotEqual(File.ReadAllText(Path.Combine(games, "2017-02-24-nyamlb-chnmlb-1", "pinEventId.txt")),
+                        File.ReadAllText(Path.Combine(games, "2017-02-24-nyamlb-chnmlb-2", "pinEventId.txt")))
+        Assert.Single(File.ReadAllLines(Path.Combine(games, "2017-02-24-nyamlb-chnmlb-1", "pinMl.txt")))
+        Assert.NotEqual("-", main.LabelMlOddsAway.Text)
+        Assert.NotEqual("-", main.LabelMlOddsHome.Text)
     End Sub
 
 End Class

@@ -65,4 +65,18 @@ Public Module TestSupport
         GetType(Windows.Forms.Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>
+    ''' Starts the stand-in host on a free port (so that a host already running here does not get in
+    ''' the way) and points the program's web requests and the bookmaker's API at it.
+    ''' </summary>
+    Public Function StartHost() As Net.HttpListener
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & port)
+        Environment.SetEnvironmentVariable("TH_API_PROXY", "http://127.0.0.1:" & port)
+        Return StandInHost.Host.Start(port, DataSetFolder)
+    End Function
+
 End Module

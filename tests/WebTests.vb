@@ -7,13 +7,7 @@ Public Class WebTests
         Dim main = OpenMainForm()
         ' Start-up makes the user folders.
         Directory.CreateDirectory(Path.Combine(thPath.TrimEnd("\"c), "user", "lineups"))
-        ' A free port, so that a host already running here does not get in the way.
-        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        probe.Start()
-        Dim port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
-        probe.Stop()
-        Dim listener = StandInHost.Host.Start(port, DataSetFolder)
-        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & port)
+        Dim listener = StartHost()
         Dim umpire, unknown As String
         Try
             lineupsWeb()
