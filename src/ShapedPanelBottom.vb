@@ -1,9 +1,3 @@
-Imports System.ComponentModel
-Imports System.Windows.Forms
-Imports System.Drawing
-Imports System.Drawing.Drawing2D
-
-
 ''' <summary>
 ''' Panel with the bottom corners cut and the top corners square.
 ''' </summary>

@@ -1,9 +1,3 @@
-Imports System.ComponentModel
-Imports System.Windows.Forms
-Imports System.Drawing
-Imports System.Drawing.Drawing2D
-
-
 ''' <summary>
 ''' Panel with the same outline as ShapedLabelLeft: left corners cut, right corners square.
 ''' </summary>
