@@ -204,13 +204,15 @@ Partial Public Class FormBetSlip
             On Error GoTo 0
         End If
         ' Indices 0 to 2, so up to three bets, get the narrow width and four or more the wider
-        ' one. Left is recomputed because the width changed after the first placement, and the +4
-        ' puts the form 4 pixels past the right screen edge.
+        ' one, both scaled like the controls by the form's auto-scale factor: the current font
+        ' width over the designer's 6 (AutoScaleDimensions, which the scaling has since replaced).
+        ' Left is recomputed because the width changed after the first placement, and the +4 puts
+        ' the form 4 pixels past the right screen edge.
         If UBound(dataArray, 1) < 3 Then
-            Width = 290
+            Width = 290 * CurrentAutoScaleDimensions.Width / 6
             Left = screenSize.width - Width + 4
         Else
-            Width = 311
+            Width = 311 * CurrentAutoScaleDimensions.Width / 6
             Left = screenSize.width - Width + 4
         End If
 

@@ -165,10 +165,10 @@ Partial Public Class FormBetSlip
                     End If
                 Next i
                 writeArrayToFile(thPath & "user\betSlip.txt", arrTmp, False)
-                ' The window is closed and shown again after the write, so it is redrawn from the
-                ' shortened file.
+                ' The window is closed and the default instance shown again after the write, so it
+                ' is redrawn from the shortened file.
                 Me.Close()
-                Me.Show()
+                My.Forms.FormBetSlip.Show()
             Else
                 ' The file is deleted rather than left empty, so later fExists checks treat the
                 ' slip as gone.

@@ -59,4 +59,29 @@ Public Class BookmakerTests
         Assert.NotEqual("-", main.LabelMlOddsHome.Text)
     End Sub
 
+    ''' <summary>
+    ''' A bet's delete box drops that bet from user\betSlip.txt and shows the slip again from the
+    ''' shorter file; the last bet's removes the file. The slip's width follows its scaled controls.
+    ''' </summary>
+    <Fact>
+    Public Sub RemovingABetKeepsTheOthersOnTheSlip()
+        OpenMainForm()
+        ' Set by the start dialog, which the slip takes its place from.
+        screenSize = Windows.Forms.Screen.PrimaryScreen.Bounds
+        Dim slipFile = Path.Combine(thPath.TrimEnd("\"c), "user", "betSlip.txt")
+        Dim bets = {"ML,nya,,-120", "ML,chn,,110", "TOT,Over,8.5,-105"}.Select(Function(b) "2017-02-24-nyamlb-chnmlb-1,42790,nya,chn," & b & ",0.55,1.02,2,no,").ToArray()
+        File.WriteAllLines(slipFile, bets)
+        Dim slip = TheHandicapper.My.MyProject.Forms.FormBetSlip
+        slip.Show()
+        Assert.InRange(slip.PictureBoxDelBet02.RectangleToScreen(slip.PictureBoxDelBet02.ClientRectangle).Right, 0, slip.RectangleToScreen(slip.ClientRectangle).Right)
+        Click(slip.PictureBoxDelBet02)
+        Assert.Equal({bets(0), bets(2)}, File.ReadAllLines(slipFile))
+        Dim shown = TheHandicapper.My.MyProject.Forms.FormBetSlip
+        Assert.True(shown.Visible)
+        Assert.Equal({True, True, False}, {shown.PanelBet01.Visible, shown.PanelBet02.Visible, shown.PanelBet03.Visible})
+        Click(shown.PictureBoxDelBet02)
+        Click(TheHandicapper.My.MyProject.Forms.FormBetSlip.PictureBoxDelBet01)
+        Assert.False(File.Exists(slipFile))
+    End Sub
+
 End Class
