@@ -39,6 +39,9 @@ Public Class FormMultiGameSim
         Dim probArrHome(8) As Object
 
         multiSim = True
+        ' The play box still holds the mouse from this click; released, the next click (pause)
+        ' reaches the control under the pointer instead of starting a run inside this one.
+        PictureBoxSim.Capture = False
         FormMain.ComboBoxSchedule.Enabled = False
         FormMain.LabelDate.ForeColor = Color.Silver
         PanelSim2.Visible = True

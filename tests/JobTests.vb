@@ -71,12 +71,25 @@ Public Class JobTests
         multi.Show()
         multi.ListViewMultiGame.Items(3).Selected = True
         multi.ListViewMultiGame.Items(4).Selected = True
-        ' Pause before the start stops the run before its first game.
-        Click(multi.PictureBoxPause)
+        ' The click on play leaves the play box holding the mouse. Pause, clicked while the first
+        ' game runs, stops the run once that game is saved, and the shown game comes back.
+        multi.PictureBoxSim.Capture = True
+        Dim held As Boolean = True
+        Dim pause As New Windows.Forms.Timer With {.Interval = 1}
+        AddHandler pause.Tick, Sub()
+                                   If multi.LabelSimGames.Text <> "Simulating game 1/2" Then Return
+                                   pause.Stop()
+                                   held = multi.PictureBoxSim.Capture
+                                   Click(multi.PictureBoxPause)
+                               End Sub
+        pause.Start()
         Click(multi.PictureBoxSim)
-        Assert.False(File.Exists(UserFile("game_data", "2017-02-24-nyamlb-chnmlb-2", "scoreMatrix.txt")))
-        Click(multi.PictureBoxSim)
+        Assert.False(held)
         Assert.True(File.Exists(UserFile("game_data", "2017-02-24-nyamlb-chnmlb-2", "scoreMatrix.txt")))
+        Assert.False(File.Exists(UserFile("game_data", "2017-02-25-chnmlb-nyamlb-1", "scoreMatrix.txt")))
+        Assert.Equal(shownGame, gameID)
+        Click(multi.PictureBoxSim)
+        Assert.True(File.Exists(UserFile("game_data", "2017-02-25-chnmlb-nyamlb-1", "scoreMatrix.txt")))
         Assert.True(File.Exists(UserFile("game_data", "2017-02-25-chnmlb-nyamlb-1", "simConfLineupsAway.txt")))
         Assert.False(File.Exists(UserFile("game_data", "2017-02-25-chnmlb-nyamlb-1", "simConfLineupsHome.txt")))
         Assert.Equal(shownGame, gameID)
