@@ -8,7 +8,8 @@ Public Class DataSetTests
         Assert.False(File.Exists(Path.Combine(folder, "dataErr.txt")))
         Assert.Equal(42790, gameDate)
         Assert.Equal(30, UBound(desTeams))
-        Assert.Equal("MLB Umpire", umpires(0, 8))
+        ' Umpires sort by "Last, First", the MLB placeholder among them.
+        Assert.Equal({"Ellis, Ray", "Hardy, Tom", "MLB Umpire", "Nolan, Pat", "Wade, Sam"}, Enumerable.Range(0, 5).Select(Function(r) umpires(r, 8)))
         ' The name-sorted rebuild keeps every pitcher once, the 999999 placeholder first.
         Assert.Equal("999999", allPitchers(0, 0))
         Assert.Equal(19, Enumerable.Range(0, UBound(allPitchers) + 1).Select(Function(r) allPitchers(r, 0)).Distinct().Count())

@@ -103,13 +103,26 @@ Public Class JobTests
         Dim shownHomeRow = homeTeamRow
         Dim backEnd As New FormBackEnd()
         backEnd.Show()
+        ' Cancel, seen before each game, stops the run after the game under way; the next run
+        ' simulates every regular-season game after the day.
+        Dim cancel As New Windows.Forms.Timer With {.Interval = 1}
+        AddHandler cancel.Tick, Sub()
+                                    If backEnd.LabelProgress.Text <> "2/2430" Then Return
+                                    cancel.Stop()
+                                    backEnd.ButtonCancel.PerformClick()
+                                End Sub
+        cancel.Start()
         backEnd.ButtonSimulate.PerformClick()
+        Dim simulated = Path.Combine(thPath.TrimEnd("\"c), "user", "season_sim", "game_data")
+        Assert.Equal(2, Directory.GetDirectories(simulated).Length)
+        backEnd.ButtonSimulate.PerformClick()
+        Assert.Equal(30, Directory.GetDirectories(simulated).Length)
         Assert.Equal(shownHomeRow, homeTeamRow)
         Assert.Equal("R", gameType)
         backEnd.ButtonProjectedWins.PerformClick()
         Dim wins = File.ReadAllLines(Path.Combine(thPath.TrimEnd("\"c), "temp.txt")).Select(Function(l) l.Split(","c)).Where(Function(r) Val(r(1)) > 0).ToDictionary(Function(r) r(0), Function(r) Val(r(1)))
         Assert.Equal({"chn", "nya"}, wins.Keys.OrderBy(Function(k) k))
-        Assert.Equal(1.0, wins.Values.Sum(), 6)
+        Assert.Equal(30.0, wins.Values.Sum(), 6)
 
         ' The NL starters fix puts the day's starter in the pitcher's lineup slot of NL home games.
         Dim lineupFile = UserFile("game_data", gameID, "customLineupHome.txt")

@@ -26,6 +26,14 @@ Public Class SimInputTests
         ' Strikeouts and walks scale with the umpire's own rates against the neutral ones.
         Dim neutral = AwayTable(False, False)
         Assert.Equal(neutral(0, 7) * umpires(findMatchArr(umpires, "900002", 0, 0), 6), picked(0, 7), 12)
+
+        ' On the screen: an umpire picked from the list is shown, and DEL goes back to the MLB umpire.
+        Dim main = TheHandicapper.My.MyProject.Forms.FormMain
+        File.Delete(Path.Combine(GameFolder(), "customUmpire.txt"))
+        main.ComboBoxUmpires.SelectedIndex = findMatchArr(umpires, "900001", 0, 0)
+        Assert.StartsWith("Pat Nolan,", main.LabelUmpire2.Text)
+        Click(main.LabelUmpireStatusDel)
+        Assert.StartsWith("MLB Umpire,", main.LabelUmpire2.Text)
     End Sub
 
     <Fact>
