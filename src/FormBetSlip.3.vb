@@ -170,7 +170,11 @@ Partial Public Class FormBetSlip
             End If
 
         Catch
-            TextBoxOddsBet02.Text = Format(selectedBetOdds, "0.000")
+            If oddsFormat = "US" Then
+                TextBoxOddsBet02.Text = selectedBetOdds
+            Else
+                TextBoxOddsBet02.Text = Format(selectedBetOdds, "0.000")
+            End If
         End Try
     End Sub
     Private Sub TextBoxOddsBet03_MouseEnter(sender As Object, e As EventArgs) Handles TextBoxOddsBet03.MouseEnter
@@ -241,7 +245,11 @@ Partial Public Class FormBetSlip
             End If
 
         Catch
-            TextBoxOddsBet03.Text = Format(selectedBetOdds, "0.000")
+            If oddsFormat = "US" Then
+                TextBoxOddsBet03.Text = selectedBetOdds
+            Else
+                TextBoxOddsBet03.Text = Format(selectedBetOdds, "0.000")
+            End If
         End Try
     End Sub
     Private Sub TextBoxOddsBet04_MouseEnter(sender As Object, e As EventArgs) Handles TextBoxOddsBet04.MouseEnter

@@ -82,8 +82,12 @@ Partial Public Class FormBetSlip
 
         Catch
             ' Any failure, including a failed read or write of the file, restores the text
-            ' captured on MouseEnter, formatted to three places.
-            TextBoxOddsBet04.Text = Format(selectedBetOdds, "0.000")
+            ' captured on MouseEnter, in decimal format with three places.
+            If oddsFormat = "US" Then
+                TextBoxOddsBet04.Text = selectedBetOdds
+            Else
+                TextBoxOddsBet04.Text = Format(selectedBetOdds, "0.000")
+            End If
             Exit Sub
         End Try
 
@@ -156,7 +160,11 @@ Partial Public Class FormBetSlip
             End If
 
         Catch
-            TextBoxOddsBet05.Text = Format(selectedBetOdds, "0.000")
+            If oddsFormat = "US" Then
+                TextBoxOddsBet05.Text = selectedBetOdds
+            Else
+                TextBoxOddsBet05.Text = Format(selectedBetOdds, "0.000")
+            End If
             Exit Sub
         End Try
 
