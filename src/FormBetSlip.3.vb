@@ -77,7 +77,6 @@ Partial Public Class FormBetSlip
                     End If
                 Next
             Next
-            writeArrayToFile(thPath & "user\betSlip.txt", textToPrint, False)
 
             'update bet payout
             If oddsFormat = "US" Then
@@ -87,6 +86,7 @@ Partial Public Class FormBetSlip
                 ' so odds of 2.500 on a bet size of 10 show 25.
                 LabelPayoutBet01.Text = "Payout: " & Math.Round(TextBoxOddsBet01.Text * TextBoxBetSizeBet01.Text, 2)
             End If
+            writeArrayToFile(thPath & "user\betSlip.txt", textToPrint, False)
 
         Catch
             ' Any failure, including a non-numeric bet size, restores the odds held since
@@ -160,7 +160,6 @@ Partial Public Class FormBetSlip
                     End If
                 Next
             Next
-            writeArrayToFile(thPath & "user\betSlip.txt", textToPrint, False)
 
             'update bet payout
             If oddsFormat = "US" Then
@@ -168,6 +167,7 @@ Partial Public Class FormBetSlip
             Else
                 LabelPayoutBet02.Text = "Payout: " & Math.Round(TextBoxOddsBet02.Text * TextBoxBetSizeBet02.Text, 2)
             End If
+            writeArrayToFile(thPath & "user\betSlip.txt", textToPrint, False)
 
         Catch
             If oddsFormat = "US" Then
@@ -235,7 +235,6 @@ Partial Public Class FormBetSlip
                     End If
                 Next
             Next
-            writeArrayToFile(thPath & "user\betSlip.txt", textToPrint, False)
 
             'update bet payout
             If oddsFormat = "US" Then
@@ -243,6 +242,7 @@ Partial Public Class FormBetSlip
             Else
                 LabelPayoutBet03.Text = "Payout: " & Math.Round(TextBoxOddsBet03.Text * TextBoxBetSizeBet03.Text, 2)
             End If
+            writeArrayToFile(thPath & "user\betSlip.txt", textToPrint, False)
 
         Catch
             If oddsFormat = "US" Then

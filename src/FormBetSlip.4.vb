@@ -65,13 +65,12 @@ Partial Public Class FormBetSlip
                             tempArray(i, j) = Round(EurToUs(CDbl(TextBoxOddsBet04.Text)), 0)
                         End If
                         tempArray(i, 9) = Round(UsToEur(CDbl(tempArray(i, j))) / (1.0 / CDbl(dataArray(i, 8))), 2)
-                    Else
+                    ElseIf Not (i = 3 And j = 9) Then
                         tempArray(i, j) = dataArray(i, j)
                     End If
                 Next
             Next
 
-            writeArrayToFile(thPath & "user\betSlip.txt", tempArray, False)
             If oddsFormat = "US" Then
                 ' Payout is stake times decimal odds, so it includes the stake. For example, a
                 ' stake of 10 at 2.500 shows "Payout: 25".
@@ -79,6 +78,7 @@ Partial Public Class FormBetSlip
             Else
                 LabelPayoutBet04.Text = "Payout: " & Round(CDbl(TextBoxOddsBet04.Text) * CDbl(TextBoxBetSizeBet04.Text), 2)
             End If
+            writeArrayToFile(thPath & "user\betSlip.txt", tempArray, False)
 
         Catch
             ' Any failure, including a failed read or write of the file, restores the text
@@ -146,18 +146,18 @@ Partial Public Class FormBetSlip
                             tempArray(i, j) = Round(EurToUs(CDbl(TextBoxOddsBet05.Text)), 0)
                         End If
                         tempArray(i, 9) = Round(UsToEur(CDbl(tempArray(i, j))) / (1.0 / CDbl(dataArray(i, 8))), 2)
-                    Else
+                    ElseIf Not (i = 4 And j = 9) Then
                         tempArray(i, j) = dataArray(i, j)
                     End If
                 Next
             Next
 
-            writeArrayToFile(thPath & "user\betSlip.txt", tempArray, False)
             If oddsFormat = "US" Then
                 LabelPayoutBet05.Text = "Payout: " & Round(CDbl(TextBoxBetSizeBet05.Text) * UsToEur(CDbl(Replace(TextBoxOddsBet05.Text, "+", ""))), 2)
             Else
                 LabelPayoutBet05.Text = "Payout: " & Round(CDbl(TextBoxOddsBet05.Text) * CDbl(TextBoxBetSizeBet05.Text), 2)
             End If
+            writeArrayToFile(thPath & "user\betSlip.txt", tempArray, False)
 
         Catch
             If oddsFormat = "US" Then

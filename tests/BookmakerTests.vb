@@ -84,4 +84,36 @@ Public Class BookmakerTests
         Assert.False(File.Exists(slipFile))
     End Sub
 
+    ''' <summary>
+    ''' New odds typed for a bet are saved with the value that follows from them (column 9, the
+    ''' odds times the probability in column 8); a refused entry gets the earlier US odds back and
+    ''' leaves the file as it was.
+    ''' </summary>
+    <Fact>
+    Public Sub EditedOddsAreSavedWithTheirValueOrRefusedWhole()
+        OpenMainForm()
+        screenSize = Windows.Forms.Screen.PrimaryScreen.Bounds
+        Dim slipFile = Path.Combine(thPath.TrimEnd("\"c), "user", "betSlip.txt")
+        File.WriteAllLines(slipFile, Enumerable.Repeat("2017-02-24-nyamlb-chnmlb-1,42790,nya,chn,ML,nya,,-120,0.55,1.02,2,no,", 4))
+        Dim slip = TheHandicapper.My.MyProject.Forms.FormBetSlip
+        slip.Show()
+        Dim raise = Sub(control As Windows.Forms.Control, name As String) GetType(Windows.Forms.Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {EventArgs.Empty})
+        raise(slip.TextBoxOddsBet04, "OnMouseEnter")
+        slip.TextBoxOddsBet04.Text = "160"
+        raise(slip.TextBoxOddsBet04, "OnMouseLeave")
+        Assert.Equal("+160", slip.TextBoxOddsBet04.Text)
+        Assert.Equal({"160", "0.55", "1.43"}, File.ReadAllLines(slipFile)(3).Split(","c).Skip(7).Take(3))
+
+        Dim saved = File.ReadAllLines(slipFile)
+        slip.TextBoxBetSizeBet02.Text = ""
+        slip.TextBoxBetSizeBet04.Text = ""
+        For Each box In {slip.TextBoxOddsBet02, slip.TextBoxOddsBet04}
+            raise(box, "OnMouseEnter")
+            box.Text = "-150"
+            raise(box, "OnMouseLeave")
+        Next
+        Assert.Equal({"-120", "+160"}, {slip.TextBoxOddsBet02.Text, slip.TextBoxOddsBet04.Text})
+        Assert.Equal(saved, File.ReadAllLines(slipFile))
+    End Sub
+
 End Class
