@@ -242,9 +242,9 @@ Partial Public Class FormBetSlip
                                     End If
                                     ' The payout is recalculated from whatever the odds box now
                                     ' shows, even when no new price was written.
-                                    If oddsFormat = "US" Then
+                                    If IsNumeric(TextBoxBetSizeBet01.Text) AndAlso oddsFormat = "US" Then
                                         LabelPayoutBet01.Text = "Payout: " & Math.Round(TextBoxBetSizeBet01.Text * UsToEur(Replace(TextBoxOddsBet01.Text, "+", "")), 2)
-                                    Else
+                                    ElseIf IsNumeric(TextBoxBetSizeBet01.Text) Then
                                         LabelPayoutBet01.Text = "Payout: " & Math.Round(TextBoxOddsBet01.Text * TextBoxBetSizeBet01.Text, 2)
                                     End If
                                     ' Lets the new odds and payout paint before the file write
@@ -338,9 +338,9 @@ Partial Public Class FormBetSlip
                                             TextBoxOddsBet02.Text = Format(UsToEur(arrTmp(i, j)), "0.000")
                                         End If
                                     End If
-                                    If oddsFormat = "US" Then
+                                    If IsNumeric(TextBoxBetSizeBet02.Text) AndAlso oddsFormat = "US" Then
                                         LabelPayoutBet02.Text = "Payout: " & Math.Round(TextBoxBetSizeBet02.Text * UsToEur(Replace(TextBoxOddsBet02.Text, "+", "")), 2)
-                                    Else
+                                    ElseIf IsNumeric(TextBoxBetSizeBet02.Text) Then
                                         LabelPayoutBet02.Text = "Payout: " & Math.Round(TextBoxOddsBet02.Text * TextBoxBetSizeBet02.Text, 2)
                                     End If
                                     Application.DoEvents()

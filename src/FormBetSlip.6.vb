@@ -73,7 +73,9 @@ Partial Public Class FormBetSlip
                                     ' This runs on the column 7 pass even when the odds box above
                                     ' was not rewritten, so it then uses whatever text the box
                                     ' already holds.
-                                    If oddsFormat = "US" Then LabelPayoutBet03.Text = "Payout: " & Math.Round(TextBoxBetSizeBet03.Text * UsToEur(Replace(TextBoxOddsBet03.Text, "+", "")), 2) Else LabelPayoutBet03.Text = "Payout: " & Math.Round(TextBoxOddsBet03.Text * TextBoxBetSizeBet03.Text, 2)
+                                    If IsNumeric(TextBoxBetSizeBet03.Text) Then
+                                        If oddsFormat = "US" Then LabelPayoutBet03.Text = "Payout: " & Math.Round(TextBoxBetSizeBet03.Text * UsToEur(Replace(TextBoxOddsBet03.Text, "+", "")), 2) Else LabelPayoutBet03.Text = "Payout: " & Math.Round(TextBoxOddsBet03.Text * TextBoxBetSizeBet03.Text, 2)
+                                    End If
                                     ' Lets the new odds and payout repaint before the file is
                                     ' rewritten.
                                     Application.DoEvents()
@@ -174,7 +176,9 @@ Partial Public Class FormBetSlip
                                             TextBoxOddsBet04.Text = Format(UsToEur(dataArrayBetSlip(i, j)), "0.000")
                                         End If
                                     End If
-                                    If oddsFormat = "US" Then LabelPayoutBet04.Text = "Payout: " & Math.Round(TextBoxBetSizeBet04.Text * UsToEur(Replace(TextBoxOddsBet04.Text, "+", "")), 2) Else LabelPayoutBet04.Text = "Payout: " & Math.Round(TextBoxOddsBet04.Text * TextBoxBetSizeBet04.Text, 2)
+                                    If IsNumeric(TextBoxBetSizeBet04.Text) Then
+                                        If oddsFormat = "US" Then LabelPayoutBet04.Text = "Payout: " & Math.Round(TextBoxBetSizeBet04.Text * UsToEur(Replace(TextBoxOddsBet04.Text, "+", "")), 2) Else LabelPayoutBet04.Text = "Payout: " & Math.Round(TextBoxOddsBet04.Text * TextBoxBetSizeBet04.Text, 2)
+                                    End If
                                     Application.DoEvents()
                                 Else
                                     dataArrayBetSlip(i, j) = dataArrayBetSlipOrig(i, j)
@@ -269,7 +273,9 @@ Partial Public Class FormBetSlip
                                             TextBoxOddsBet05.Text = Format(UsToEur(dataArrayBetSlip(i, j)), "0.000")
                                         End If
                                     End If
-                                    If oddsFormat = "US" Then LabelPayoutBet05.Text = "Payout: " & Math.Round(TextBoxBetSizeBet05.Text * UsToEur(Replace(TextBoxOddsBet05.Text, "+", "")), 2) Else LabelPayoutBet05.Text = "Payout: " & Math.Round(TextBoxOddsBet05.Text * TextBoxBetSizeBet05.Text, 2)
+                                    If IsNumeric(TextBoxBetSizeBet05.Text) Then
+                                        If oddsFormat = "US" Then LabelPayoutBet05.Text = "Payout: " & Math.Round(TextBoxBetSizeBet05.Text * UsToEur(Replace(TextBoxOddsBet05.Text, "+", "")), 2) Else LabelPayoutBet05.Text = "Payout: " & Math.Round(TextBoxOddsBet05.Text * TextBoxBetSizeBet05.Text, 2)
+                                    End If
                                     Application.DoEvents()
                                 Else
                                     dataArrayBetSlip(i, j) = dataArrayBetSlipOrig(i, j)
@@ -319,12 +325,12 @@ Partial Public Class FormBetSlip
     End Sub
 
     ''' <summary>
-    ''' The slip file is deleted before the form closes. DeleteFile throws if the file does not
-    ''' exist, and then the form stays open and the main window's label stays visible.
+    ''' The slip file is deleted, if it exists, before the form closes and the main window's
+    ''' label is hidden.
     ''' </summary>
     Private Sub LabelRemoveAllBets_Click(sender As Object, e As EventArgs) Handles LabelRemoveAllBets.Click
 
-        My.Computer.FileSystem.DeleteFile(thPath & "user\betSlip.txt")
+        If fExists(thPath & "user\betSlip.txt") Then My.Computer.FileSystem.DeleteFile(thPath & "user\betSlip.txt")
         Me.Close()
         FormMain.LabelBetSlip.Visible = False
         Application.DoEvents()
