@@ -90,7 +90,7 @@ Partial Public Class FormBetSlip
                                 bOddNow = Format(betSlipArray(i, 7), "0")
                             End If
                             msg = betSlipArray(i, 2) & "@" & betSlipArray(i, 3) & vbNewLine & _
-                                    "Odds changed: " & bOdd & " -> " & bOddNow & vbNewLine & _
+                                    "Odds changed: " & bOddNow & " -> " & bOdd & vbNewLine & _
                                     vbNewLine & _
                                     "Place bet?"
                         Else
@@ -137,6 +137,7 @@ Partial Public Class FormBetSlip
                         End If
                     Else 'Not IsNumeric(lineId(0, 0))
                         errMsg = betSlipArray(i, 2) & "@" & betSlipArray(i, 3) & vbNewLine & "EVENT DOES NOT EXIST"
+                        Exit For
                     End If
 
                 Else
