@@ -55,7 +55,7 @@ Public Class FormHelp
                 selectedText = "Choose how much stats for current season, last two weeks or last two seasons should be considered when creating player probabilities. Player projections and league average stats can (should) also be included." & vbCrLf & vbCrLf &
                     "Select the lower boundary for which full percentage of the stat considered are used. If for example a batter has 45 plate appearences on his belt the current season, current season is set to 40 % and PA for max To 450 PAs, only 10 % (45/450) of current season stats are going to be used for this players probability distribution. The remaining 30 % is transfered to player projection and league average."
             Case "Expected value"
-                selectedText = "EV (expected value) is calculated by dividing odds (decimal/european) with the inverese of probability [eg. +115/(1/52%) = 1.923/(1/0.52) = 1.12]. A value greater than one (1) means there is value on the bet."
+                selectedText = "EV (expected value) is calculated by dividing odds (decimal/european) with the inverese of probability [eg. +115/(1/52%) = 2.15/(1/0.52) = 1.12]. A value greater than one (1) means there is value on the bet."
             Case "Place bet"
                 selectedText = "When you place a bet (either real money wager with Pinnacle or play money wager) the bet is stored to the betHistory.txt file which is located in the user-folder (location is shown on start screen). If you are manually editing the file, remember to leave the cursor to the last empty line in the textfile."
             ' The group nodes "General", "Settings", "Lineups" and "Bet" have no Case of their own
