@@ -46,12 +46,17 @@ Public Class FormIni2
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
         On Error Resume Next
         Dim appVersion As String = ""
+        Dim checkFailed As Boolean = False
         dlFile("http://www.th-data.example/th4_version.txt", thPath & "temp\version_update.txt")
         importTextFile(thPath & "temp\version_update.txt", False)
         appVersion = dataArray(0, 0) & "." & dataArray(1, 0) & "." & dataArray(2, 0)
+        checkFailed = (Err.Number <> 0)
         On Error GoTo 0
 
-        If appVersion <> thVersion Then
+        If checkFailed Then
+            showMsgBox("info.png", "Unable to check for a new version. Please try again later.", False, "Ok", "Cancel", Me.Left + Me.Width / 2 - FormMsgBox.Width / 2,
+                                                                                                                                                  Me.Top + Me.Height / 2 - FormMsgBox.Height / 2)
+        ElseIf appVersion <> thVersion Then
             showMsgBox("info.png", "New version of The Handicapper is available. Visit website for download.", False, "Ok", "Cancel", Me.Left + Me.Width / 2 - FormMsgBox.Width / 2,
                                                                                                                                                   Me.Top + Me.Height / 2 - FormMsgBox.Height / 2)
         Else
@@ -63,6 +68,7 @@ Public Class FormIni2
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
         Dim lastUpdateDate As Double
         Dim lastUpdateVer As Integer
+        Dim checkFailed As Boolean = False
 
         'Get current data update date
         If fExists(thPath & "dataErr.txt") Then
@@ -90,7 +96,14 @@ Public Class FormIni2
         importTextFile(thPath & "temp\data_update.txt", False)
         lastUpdateDate = dataArray(0, 0)
         lastUpdateVer = dataArray(1, 0)
+        checkFailed = (Err.Number <> 0)
         On Error GoTo 0
+
+        If checkFailed Then
+            showMsgBox("info.png", "Unable to check for a data update. Please try again later.", False, "Ok", "Cancel", Me.Left + Me.Width / 2 - FormMsgBox.Width / 2,
+                                                                                                                      Me.Top + Me.Height / 2 - FormMsgBox.Height / 2)
+            Exit Sub
+        End If
 
         'If available, download
         If lastUpdateDate > dataUpdateDate Or (lastUpdateDate = dataUpdateDate AndAlso lastUpdateVer > dataUpdateVersion) Or fExists(thPath & "dataErr.txt") Then

@@ -126,7 +126,7 @@ Module ModuleFile
     End Sub
 
     Sub dlFile(ByVal f As String, ByVal p As String)
-        My.Computer.Network.DownloadFile(f, p)
+        My.Computer.Network.DownloadFile(f, p, "", "", False, 100000, True)
     End Sub
 
     Function fExists(ByVal f As String) As Boolean

@@ -46,4 +46,35 @@ Public Class StartTests
         f.Close()
     End Sub
 
+    ''' <summary>
+    ''' The start dialog's checks ask the data host each time and say so when it cannot be reached;
+    ''' Yes to the offered update downloads and unpacks the data set.
+    ''' </summary>
+    <Fact>
+    Public Sub StartDialogChecksAndDownloadsFromTheDataHost()
+        ' The start-up (MyApplication) makes the files folder's temp\.
+        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "th-start-" & Guid.NewGuid().ToString("N"), "temp")).Parent.FullName
+        thPath = folder & "\"
+        Dim listener = StartHost()
+        Dim f As New FormIni2()
+        f.Show()
+        Dim answer = AnswerBoxes(True)
+        Try
+            Click(f.PictureBox1)
+            Click(f.PictureBox1)
+            Click(f.PictureBox2)
+        Finally
+            listener.Close()
+            Environment.SetEnvironmentVariable("TH_API_PROXY", Nothing)
+        End Try
+        Click(f.PictureBox1)
+        Click(f.PictureBox2)
+        answer.Stop()
+        Assert.Equal({"You have the latest version of The Handicapper in use.", "You have the latest version of The Handicapper in use.",
+                      "Data update (2017-02-24-v1) is available. Download now?", "Data update completed.",
+                      "Unable to check for a new version. Please try again later.", "Unable to check for a data update. Please try again later."}, BoxTexts)
+        Assert.Equal("2017-02-24-v1", f.LabelDataVersion.Text)
+        f.Close()
+    End Sub
+
 End Class
