@@ -147,9 +147,9 @@ Partial Public Class FormMain
             Next
         End If
 
-        weatherWeb()
         ToolStripStatusLabel1.Text = "Getting weather data from web"
         Application.DoEvents()
+        weatherWeb()
 
         ' The selected game and lineups are redrawn only after all files above are written, so the
         ' view shows the new data.
@@ -195,11 +195,15 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub PictureBoxCalendar_MouseHover(sender As Object, e As EventArgs) Handles PictureBoxCalendar.MouseHover
+        Dim oldImage As System.Drawing.Image = PictureBoxCalendar.Image
         PictureBoxCalendar.Image = Image.FromFile(thPath & "pictures\general\calendar_white.png")
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     Private Sub PictureBoxCalendar_MouseLeave(sender As Object, e As EventArgs) Handles PictureBoxCalendar.MouseLeave
+        Dim oldImage As System.Drawing.Image = PictureBoxCalendar.Image
         PictureBoxCalendar.Image = Image.FromFile(thPath & "pictures\general\calendar_gray.png")
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     Private Sub PictureBoxCalendar_Click(sender As Object, e As EventArgs) Handles PictureBoxCalendar.Click
