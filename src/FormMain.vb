@@ -146,8 +146,8 @@ Partial Public Class FormMain
                 ' up in desTeams and shown as away "at" home.
                 ComboBoxSchedule.Items.Add(Replace(Format(TimeValue(schedule(aI, 2)), "h:mm"), ".", ":") & "   " & desTeams(findMatchArr(desTeams, schedule(aI, 6), 0, 0, False), 2) & " at " & desTeams(findMatchArr(desTeams, schedule(aI, 7), 0, 0, False), 2))
             Next
-            ' If no game matched, the list is empty and this throws. The Catch then skips the
-            ' shading and the back-end check.
+            ' If no game matched, findMatchArr gives row 0 for both ends, so row 0's game is
+            ' listed and the list is never empty.
             ComboBoxSchedule.SelectedIndex = 0
 
             LabelDate.Text = xlDateToDate(gameDate, "MMM d, yyyy")
