@@ -16,8 +16,8 @@ Partial Public Class FormSettings
         ' Both "," and "." are turned into ds, so either one is accepted as the decimal separator.
         If IsNumeric(defaultBetSizeTemp) Then
             tempVal1 = Replace(Replace(defaultBetSizeTemp, ",", ds), ".", ds)
-            ' Zero passes this check; only negative values are rejected.
-            If tempVal1 < 0 Then
+            ' Sizes that round to zero or below are rejected.
+            If Math.Round(tempVal1, 1) <= 0 Then
                 showMsgBox("warning.png", "Default bet size must be > 0.", False, "Ok", "Cancel", Me.Left + Me.Width / 2 - FormMsgBox.Width / 2, Me.Top + Me.Height / 2 - FormMsgBox.Height / 2)
                 Return
             Else
@@ -33,8 +33,8 @@ Partial Public Class FormSettings
         defaultSimNrTemp = Replace(Replace(TextBoxNrOfSims.Text, ",", ds), ".", ds)
         If IsNumeric(defaultSimNrTemp) Then
             tempVal1 = Replace(Replace(defaultSimNrTemp, ",", ds), ".", ds)
-            ' Zero passes here too; only negative counts are rejected.
-            If tempVal1 < 0 Then
+            ' Counts that round to zero or below are rejected.
+            If Math.Round(tempVal1, 0) <= 0 Then
                 showMsgBox("warning.png", "Number of simulations must be > 0.", False, "Ok", "Cancel", Me.Left + Me.Width / 2 - FormMsgBox.Width / 2, Me.Top + Me.Height / 2 - FormMsgBox.Height / 2)
                 Return
             Else
