@@ -10,7 +10,7 @@ Module ModuleData
         dlCancel = False
         WC.DownloadFileAsync(New System.Uri("http://www.datahost.example/uploads/th4_data_pictures.zip"), thPath & "temp\th4_data_pictures.zip")
 
-        While FormIni2.ProgressBarIni.Value <> 100
+        While WC.IsBusy
             If showProgress = True Then
                 If selForm = "FormIni2" Then FormIni2.ProgressBarIni.Value = dlProgress
                 Application.DoEvents()
