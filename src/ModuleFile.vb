@@ -84,7 +84,7 @@ Module ModuleFile
 
     Function writeArrayToFile(ByVal f As String, ByVal arr As Object, ByVal append As Boolean)
 
-        On Error Resume Next
+        On Error GoTo writeError
 
         If append = False Then
             FileOpen(1, f, OpenMode.Output)
@@ -118,6 +118,13 @@ Module ModuleFile
         FileClose(1)
 
         On Error GoTo 0
+
+        Exit Function
+
+writeError:
+        Dim writeEx As Exception = Err.GetException()
+        FileClose(1)
+        Throw writeEx
 
     End Function
 
