@@ -58,6 +58,8 @@ Module ModuleGcGeneral
         gameType = schedule(gameRow, 4)
 
         With FormMain
+            ' Each picture replaced below is disposed once its box shows the new one.
+            Dim oldImage As System.Drawing.Image
             .LabelMatchup.Text = desTeams(awayTeamRow, 1) & " at " & desTeams(homeTeamRow, 1)
             .LabelMatchupDateTime.Text = Replace(Format(TimeValue(schedule(gameRow, 2)), "h:mm"), ".", ":") & ", " & General.xlDateToDate(schedule(gameRow, 1), "d MMMM, yyyy")
 
@@ -102,7 +104,9 @@ Module ModuleGcGeneral
                 .PanelWeather.Visible = True
                 .LabelForecast.Text = tempWx(1)
                 .PictureBoxWeather1.Visible = True
+                oldImage = .PictureBoxWeather1.Image
                 .PictureBoxWeather1.Image = Image.FromFile(tempWx(5))
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 .LabelTemp1.Text = tempWx(2)
                 .LabelTemp2.Text = tempWx(3)
                 ' LabelTemp2 sits directly after LabelTemp1, so it is repositioned every time
@@ -110,7 +114,9 @@ Module ModuleGcGeneral
                 .LabelTemp2.Left = .LabelTemp1.Left + .LabelTemp1.Width
 
                 If tempWx(6) <> "" Then
+                    oldImage = .PictureBoxWeather2.Image
                     .PictureBoxWeather2.Image = Image.FromFile(tempWx(6))
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 End If
 
                 If tempWx(4) <> "" Then
@@ -254,7 +260,9 @@ cont:
 
 
             'AWAY TEAM
+            oldImage = .PictureBoxAway.Image
             .PictureBoxAway.Image = Image.FromFile(thPath & "pictures\logos\" & awayTeamShort & ".png")
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             .LabelTeamAway.Text = desTeams(awayTeamRow, 1)
             .LabelTeamAway2.Text = UCase(desTeams(awayTeamRow, 2))
             .LabelSpTeamAway.Text = UCase(awayTeamShort)
@@ -306,7 +314,9 @@ cont:
                 ' the picture is hidden.
                 If fExists(thPath & "pictures\players\small\" & dataArray(0, 0) & ".png") Then
                     .PictureBoxSpAway2.Visible = True
+                    oldImage = .PictureBoxSpAway2.Image
                     .PictureBoxSpAway2.Image = Image.FromFile(thPath & "pictures\players\small\" & dataArray(0, 0) & ".png")
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 Else
                     .PictureBoxSpAway2.Visible = False
                 End If
@@ -337,7 +347,9 @@ cont:
             End If
 
             'HOME TEAM
+            oldImage = .PictureBoxHome.Image
             .PictureBoxHome.Image = Image.FromFile(thPath & "pictures\logos\" & homeTeamShort & ".png")
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             .LabelTeamHome.Text = desTeams(homeTeamRow, 1)
             .LabelTeamHome2.Text = UCase(desTeams(homeTeamRow, 2))
             .LabelSpTeamHome.Text = UCase(homeTeamShort)
@@ -379,7 +391,9 @@ cont:
 
                 If fExists(thPath & "pictures\players\small\" & dataArray(0, 0) & ".png") Then
                     .PictureBoxSpHome2.Visible = True
+                    oldImage = .PictureBoxSpHome2.Image
                     .PictureBoxSpHome2.Image = Image.FromFile(thPath & "pictures\players\small\" & dataArray(0, 0) & ".png")
+                    If oldImage IsNot Nothing Then oldImage.Dispose()
                 Else
                     .PictureBoxSpHome2.Visible = False
                 End If
@@ -664,7 +678,7 @@ cont:
             If pHome > 0 Then
                 If fExists(thPath & "user\game_data\" & gameID & "\pinMl.txt") Then
                     importTextFile(thPath & "user\game_data\" & gameID & "\pinMl.txt", False)
-                    If CStr(dataArray(UBound(dataArray), 1)) <> "" Then
+                    If CStr(dataArray(UBound(dataArray), 2)) <> "" Then
                         mlEventHome = UsToEur(dataArray(UBound(dataArray), 2)) / (1 / pHome)
                         .LabelMlEvHome.Text = Format(mlEventHome, "0.00")
                         .PanelMlEvHome3.Width = Math.Min(Math.Max((mlEventHome - 1) * 100 + 30, 23), 58)
@@ -1019,7 +1033,7 @@ cont:
             Next
 
             ' Unfilled rows are blanked so the list and the colour blocks show empty slots. With
-            ' no finished games nothing is written to the list view.
+            ' no finished games the list view is only emptied.
             If j < 10 Then
                 If j > 0 Then
                     For row = j To 9
@@ -1032,6 +1046,8 @@ cont:
 
             If j > 0 Then
                 General.lvAddElements(.ListViewLast10Away, tempArray, ret1Array, False, 0, True, tempArrayWidth)
+            Else
+                .ListViewLast10Away.Items.Clear()
             End If
 
             ' Labels G1 to G9 take rows 0 to 8, and G0 takes row 9, the tenth game. Row 0 is the
@@ -1080,7 +1096,7 @@ cont:
             ReDim tempArrayWidth(5)
             tempArray(0) = ""
             tempArray(1) = "Date"
-            tempArray(2) = "home/Home"
+            tempArray(2) = "Away/Home"
             tempArray(3) = "Vs"
             tempArray(4) = "Res"
             tempArray(5) = "W/L"
@@ -1158,6 +1174,8 @@ cont:
 
             If j > 0 Then
                 General.lvAddElements(.ListViewLast10Home, tempArray, ret1Array, False, 0, True, tempArrayWidth)
+            Else
+                .ListViewLast10Home.Items.Clear()
             End If
 
             For Each ctrl As Control In .PanelLast10Home.Controls
@@ -1219,7 +1237,7 @@ cont:
             row2 = General.findMatchArr(allPitchers, injuries(row, 0), 0, 0, False)
             ' Injury columns appear in the order 1, 3, then 2 in brackets. The name comes from
             ' column 2 of allPitchers or allBatters.
-            Text = allPitchers(row2, 2) & " (" & UCase(awayTeamShort) & "): " & injuries(row, 1) & ", " & injuries(row, 3) & " (" & injuries(row, 2) & ")"
+            Text = "-" & allPitchers(row2, 2) & " (" & UCase(awayTeamShort) & "): " & injuries(row, 1) & ", " & injuries(row, 3) & " (" & injuries(row, 2) & ")"
         End If
 
         For i = 0 To 8
