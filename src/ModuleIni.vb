@@ -293,12 +293,12 @@ Module ModuleIni
                                                                         Dim index As Integer
                                                                         Dim k As Integer
                                                                         ' Rebuilds the pitcher table in name order. For each
-                                                                        ' sorted name, the row found by that name gives an
-                                                                        ' id, which is then looked for in the sorted id list
+                                                                        ' sorted position, the row found by the id there
+                                                                        ' gives an id, which is then looked for in the sorted id list
                                                                         ' starting at position i + j. The row holding the id
                                                                         ' found there becomes row i of empArr.
                                                                         For i = 0 To UBound(allPitchers, 1) Step 1
-                                                                            index = findMatchArr(allPitchers, firstSort(i), 1, 0, False)
+                                                                            index = findMatchArr(allPitchers, secondSort(i), 0, 0, False)
                                                                             ' j is forced to -i only for the first ten rows, so
                                                                             ' their id search starts at sorted position 0. From
                                                                             ' row 10 on, j carries over from the previous row,
@@ -410,7 +410,7 @@ Module ModuleIni
                                                                                             j = 0
                                                                                             empArr = New Object(UBound(allBatters, 1), UBound(allBatters, 2)) {}
                                                                                             For i = 0 To UBound(allBatters, 1) Step 1
-                                                                                                index = findMatchArr(allBatters, firstSort(i), 1, 0, False)
+                                                                                                index = findMatchArr(allBatters, secondSort(i), 0, 0, False)
                                                                                                 If i < 10 Then
                                                                                                     j = -1 * i
                                                                                                 End If

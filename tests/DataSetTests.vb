@@ -16,6 +16,24 @@ Public Class DataSetTests
         Assert.Equal(1.0, Enumerable.Range(0, 9).Sum(Function(c) CDbl(leagueAvgProb(2, c))), 6)
     End Sub
 
+    <Fact>
+    Public Sub PlayersSharingANameKeepTheirOwnRows()
+        Dim folder = NewFilesFolder()
+        File.AppendAllText(Path.Combine(folder, "data", "players", "pitchers", "des", "all_pitchers.txt"), vbCrLf & "110099,Noble| Carl,Carl Noble,C. Noble,L,0,0,0")
+        File.AppendAllText(Path.Combine(folder, "data", "players", "batters", "des", "all_batters.txt"), vbCrLf & "100099,Nash| Tom,Tom Nash,T. Nash,L,0,0,0")
+        thPath = folder & "\"
+        ModuleIni.initialize()
+
+        For Each table In {allPitchers, allBatters}
+            Dim ids = Enumerable.Range(0, UBound(table) + 1).Select(Function(r) CStr(table(r, 0))).ToList()
+            Assert.Equal(ids.Count, ids.Distinct().Count())
+        Next
+        Assert.Equal(20, UBound(allPitchers) + 1)
+        Assert.Equal("L", allPitchers(findMatchArr(allPitchers, "110099", 0, 0, False), 4))
+        Assert.Equal("R", allBatters(findMatchArr(allBatters, "100001", 0, 0, False), 4))
+        Assert.Equal("L", allBatters(findMatchArr(allBatters, "100099", 0, 0, False), 4))
+    End Sub
+
     ''' <summary>
     ''' A missing table stops the start with "Data is missing" and leaves the step number in
     ''' dataErr.txt. initialize() then ends the process, so the case runs in a child process: this
