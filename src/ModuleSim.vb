@@ -78,7 +78,7 @@ Module ModuleSim
                         c1 = 0
                     ElseIf awayPBatProb(cl, 14) = "R" Then
                         c1 = 0
-                    Else : c1 = 0
+                    Else : c1 = 10
                     End If
                     If awayPPitProb(rw, 14) = "R" Then
                         c2 = 0
@@ -119,7 +119,7 @@ Module ModuleSim
                     clBStrength = desTeams(homeTeamRow, 20) / 100
                 Else
                     If awayPBatProb(cl, 14) = "S" Then
-                        If awayPPitProb(cl, 14) = "R" Then
+                        If awayPPitProb(rw \ 10, 14) = "R" Then
                             rwPStrength = desTeams(homeTeamRow, 13) / 100
                             clPStrength = desTeams(homeTeamRow, 15) / 100
                             rwBStrength = desTeams(homeTeamRow, 17) / 100
@@ -204,6 +204,7 @@ Module ModuleSim
                     ' each hit type (1B, 2B, 3B, HR tables of the same layout).
                     ' Direction 8 keeps the temperature factors.
                     If windArr <> "" Then
+                        windRow = UBound(weatherWind1B, 2)
                         For c = 1 To UBound(weatherWind1B, 2) - 1
                             ' A wind speed of 0 uses wind row 1.
                             If CInt(dataArray(0, 4)) = 0 Then
