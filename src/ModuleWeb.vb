@@ -111,6 +111,8 @@ Module ModuleWeb
                 End If
 
             End If
+            ' Each player has two links (photo and name), so the second one is passed over here.
+            If InStr(ps, uriText, "playerProfile.jsp?name=") = 0 Then Exit For
             ps = InStr(ps, uriText, "playerProfile.jsp?name=") + 23
             pe = InStr(ps, uriText, "&team=")
         Next
@@ -371,6 +373,9 @@ xxx:
                     zz = zz + 1
 
                 Catch
+                    pe = pe + 5
+                    ps = pe
+                    zz = zz + 1
                 End Try
 
             Loop
@@ -393,7 +398,9 @@ xxx:
 
             Dim u1, u2 As Integer
             'ump
-            u1 = InStr(1, xml, "HP: ") + 4
+            u1 = InStr(1, xml, "HP: ")
+            If u1 = 0 Then Return ""
+            u1 += 4
             'must have at least one space in ump name now
             u2 = InStr(u1, xml, ". ")
             ' The name runs from "HP: " to the first ". ". Any failure returns "".
