@@ -27,6 +27,7 @@ Public Class ShapedLabel
         End Get
         Set(ByVal value As Color)
             _borderColor = value
+            pen.Dispose()
             pen = New Pen(_borderColor, penWidth)
             Invalidate()
         End Set
@@ -110,6 +111,8 @@ Public Class ShapedLabel
 
         ' Pixels outside the path are neither shown nor clicked.
         Region = New Region(grafPath)
+        e.Graphics.DrawPath(pen, grafPath)
+        grafPath.Dispose()
     End Sub
 #End Region
 End Class

@@ -26,6 +26,7 @@ Public Class ShapedLabelRight
         End Get
         Set(ByVal value As Color)
             _borderColor = value
+            pen.Dispose()
             pen = New Pen(_borderColor, penWidth)
             Invalidate()
         End Set

@@ -23,6 +23,7 @@ Public Class ShapedPanelLeft
         End Get
         Set(ByVal value As Color)
             _borderColor = value
+            pen.Dispose()
             pen = New Pen(_borderColor, penWidth)
             Invalidate()
         End Set
@@ -99,6 +100,8 @@ Public Class ShapedPanelLeft
         ' Child controls are clipped by this region too, so parts of them inside the cut corners
         ' are hidden.
         Region = New Region(grafPath)
+        e.Graphics.DrawPath(pen, grafPath)
+        grafPath.Dispose()
     End Sub
 #End Region
 End Class

@@ -29,6 +29,7 @@ Public Class ShapedPanelRight
         End Get
         Set(ByVal value As Color)
             _borderColor = value
+            pen.Dispose()
             pen = New Pen(_borderColor, penWidth)
             Invalidate()
         End Set
