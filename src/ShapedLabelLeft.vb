@@ -26,6 +26,7 @@ Public Class ShapedLabelLeft
         End Get
         Set(ByVal value As Color)
             _borderColor = value
+            pen.Dispose()
             pen = New Pen(_borderColor, penWidth)
             Invalidate()
         End Set
@@ -107,6 +108,8 @@ Public Class ShapedLabelLeft
 
         ' Pixels outside the path are neither shown nor clicked.
         Region = New Region(grafPath)
+        e.Graphics.DrawPath(pen, grafPath)
+        grafPath.Dispose()
     End Sub
 #End Region
 End Class
