@@ -108,6 +108,8 @@ Public Class ShapedLabelRight
 
         ' Pixels outside the path are neither shown nor clicked.
         Region = New Region(grafPath)
+        e.Graphics.DrawPath(pen, grafPath)
+        grafPath.Dispose()
     End Sub
 #End Region
 End Class
