@@ -109,6 +109,8 @@ Public Class ShapedLabelTop
         ' Anything MyBase.OnPaint drew outside the path is hidden, and those pixels take no
         ' clicks.
         Region = New Region(grafPath)
+        e.Graphics.DrawPath(pen, grafPath)
+        grafPath.Dispose()
     End Sub
 #End Region
 End Class
