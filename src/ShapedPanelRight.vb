@@ -111,6 +111,8 @@ Public Class ShapedPanelRight
         ' Child controls are clipped by this region too, so parts of them inside the cut corners
         ' are hidden.
         Region = New Region(grafPath)
+        e.Graphics.DrawPath(pen, grafPath)
+        grafPath.Dispose()
     End Sub
 #End Region
 End Class
