@@ -67,7 +67,11 @@ Away:
             FormM.LabelSpAwayHand.Text = dataArray(1, 10) & "HP"
             If fExists(thPath & "pictures\players\small\" & awayPitcher & ".png") Then
                 FormM.PictureBoxSpAway.Visible = True
-                FormM.PictureBoxSpAway.Image = Image.FromFile(thPath & "pictures\players\small\" & awayPitcher & ".png")
+                Dim oldImg As System.Drawing.Image = FormM.PictureBoxSpAway.Image
+                Using img As System.Drawing.Image = Image.FromFile(thPath & "pictures\players\small\" & awayPitcher & ".png")
+                    FormM.PictureBoxSpAway.Image = New Bitmap(img)
+                End Using
+                If oldImg IsNot Nothing Then oldImg.Dispose()
             Else
                 FormM.PictureBoxSpAway.Visible = False
             End If
@@ -250,7 +254,11 @@ Home:
             FormM.LabelSpHomeHand.Text = dataArray(1, 10) & "HP"
             If fExists(thPath & "pictures\players\small\" & homePitcher & ".png") Then
                 FormM.PictureBoxSpHome.Visible = True
-                FormM.PictureBoxSpHome.Image = Image.FromFile(thPath & "pictures\players\small\" & homePitcher & ".png")
+                Dim oldImg As System.Drawing.Image = FormM.PictureBoxSpHome.Image
+                Using img As System.Drawing.Image = Image.FromFile(thPath & "pictures\players\small\" & homePitcher & ".png")
+                    FormM.PictureBoxSpHome.Image = New Bitmap(img)
+                End Using
+                If oldImg IsNot Nothing Then oldImg.Dispose()
             Else
                 FormM.PictureBoxSpHome.Visible = False
             End If
@@ -521,7 +529,7 @@ FillLa:
                 lvA(d, 6) = Format(wOBA(allBattersSeasonStats(r, 4), allBattersSeasonStats(r, 5), allBattersSeasonStats(r, 6),
                                         allBattersSeasonStats(r, 7), allBattersSeasonStats(r, 8), allBattersSeasonStats(r, 10),
                                         allBattersSeasonStats(r, 2)), "0.000")
-            ElseIf r > 0 AndAlso gameType = allBattersSeasonStats(r + 1, 1) AndAlso allBattersSeasonStats(r + 1, 0) _
+            ElseIf r > 0 AndAlso r < UBound(allBattersSeasonStats) AndAlso gameType = allBattersSeasonStats(r + 1, 1) AndAlso allBattersSeasonStats(r + 1, 0) _
                 = awayLineup(d, 0) Then
                 lvA(d, 2) = CInt(allBattersSeasonStats(r + 1, 2))
                 lvA(d, 3) = CInt(allBattersSeasonStats(r + 1, 3))
@@ -538,7 +546,7 @@ FillLa:
                 lvA(d, 6) = Format(wOBA(allBattersSeasonStats(r, 4), allBattersSeasonStats(r, 5), allBattersSeasonStats(r, 6),
                                         allBattersSeasonStats(r, 7), allBattersSeasonStats(r, 8), allBattersSeasonStats(r, 10),
                                         allBattersSeasonStats(r, 2)), "0.000")
-            ElseIf r > 0 AndAlso gameType <> "S" And allBattersSeasonStats(r + 1, 1) = "R" _
+            ElseIf r > 0 AndAlso r < UBound(allBattersSeasonStats) AndAlso gameType <> "S" And allBattersSeasonStats(r + 1, 1) = "R" _
                 AndAlso allBattersSeasonStats(r + 1, 0) = awayLineup(d, 0) Then
                 lvA(d, 2) = CInt(allBattersSeasonStats(r + 1, 2))
                 lvA(d, 3) = CInt(allBattersSeasonStats(r + 1, 3))
@@ -681,7 +689,7 @@ FillH:
                 lvA(d, 6) = Format(wOBA(allBattersSeasonStats(r, 4), allBattersSeasonStats(r, 5), allBattersSeasonStats(r, 6),
                                         allBattersSeasonStats(r, 7), allBattersSeasonStats(r, 8), allBattersSeasonStats(r, 10),
                                         allBattersSeasonStats(r, 2)), "0.000")
-            ElseIf r > 0 AndAlso gameType = allBattersSeasonStats(r + 1, 1) AndAlso allBattersSeasonStats(r + 1, 0) =
+            ElseIf r > 0 AndAlso r < UBound(allBattersSeasonStats) AndAlso gameType = allBattersSeasonStats(r + 1, 1) AndAlso allBattersSeasonStats(r + 1, 0) =
                 homeLineup(d, 0) Then
                 lvA(d, 2) = CInt(allBattersSeasonStats(r + 1, 2))
                 lvA(d, 3) = CInt(allBattersSeasonStats(r + 1, 3))
@@ -698,7 +706,7 @@ FillH:
                 lvA(d, 6) = Format(wOBA(allBattersSeasonStats(r, 4), allBattersSeasonStats(r, 5), allBattersSeasonStats(r, 6),
                                         allBattersSeasonStats(r, 7), allBattersSeasonStats(r, 8), allBattersSeasonStats(r, 10),
                                         allBattersSeasonStats(r, 2)), "0.000")
-            ElseIf r > 0 AndAlso gameType <> "S" And allBattersSeasonStats(r + 1, 1) = "R" _
+            ElseIf r > 0 AndAlso r < UBound(allBattersSeasonStats) AndAlso gameType <> "S" And allBattersSeasonStats(r + 1, 1) = "R" _
                 AndAlso allBattersSeasonStats(r + 1, 0) = homeLineup(d, 0) Then
                 lvA(d, 2) = CInt(allBattersSeasonStats(r + 1, 2))
                 lvA(d, 3) = CInt(allBattersSeasonStats(r + 1, 3))
@@ -721,6 +729,7 @@ FillH:
             If startMacroOn = False Then General.endMacro()
         Else
             FormM = Nothing
+            If startMacroOn = False Then General.endMacro()
         End If
 
     End Sub
@@ -814,7 +823,7 @@ FillBu:
                 End If
                 lvA(d, 5) = CInt(allPitchersSeasonStats(r, 7))
 
-            ElseIf r > 0 AndAlso allPitchersSeasonStats(r + 1, 1) = gameType AndAlso allPitchersSeasonStats(r + 1, 0) =
+            ElseIf r > 0 AndAlso r < UBound(allPitchersSeasonStats) AndAlso allPitchersSeasonStats(r + 1, 1) = gameType AndAlso allPitchersSeasonStats(r + 1, 0) =
                     awayBullpen(d + 1, 0) Then
                 lvA(d, 2) = Math.Round(CDbl(allPitchersSeasonStats(r + 1, 53)), 1)
                 lvA(d, 3) = CInt(allPitchersSeasonStats(r + 1, 11))
@@ -835,7 +844,7 @@ FillBu:
                 End If
                 lvA(d, 5) = CInt(allPitchersSeasonStats(r, 7))
 
-            ElseIf r > 0 AndAlso gameType <> "S" And allPitchersSeasonStats(r + 1, 1) = "R" _
+            ElseIf r > 0 AndAlso r < UBound(allPitchersSeasonStats) AndAlso gameType <> "S" And allPitchersSeasonStats(r + 1, 1) = "R" _
                 AndAlso allPitchersSeasonStats(r + 1, 0) = awayBullpen(d + 1, 0) Then
                 lvA(d, 2) = Math.Round(CDbl(allPitchersSeasonStats(r + 1, 53)), 1)
                 lvA(d, 3) = CInt(allPitchersSeasonStats(r + 1, 11))
@@ -936,7 +945,7 @@ FillBuH:
                 End If
                 lvA(d, 5) = CInt(allPitchersSeasonStats(r, 7))
 
-            ElseIf r > 0 AndAlso allPitchersSeasonStats(r + 1, 1) = gameType AndAlso allPitchersSeasonStats(r + 1, 0) =
+            ElseIf r > 0 AndAlso r < UBound(allPitchersSeasonStats) AndAlso allPitchersSeasonStats(r + 1, 1) = gameType AndAlso allPitchersSeasonStats(r + 1, 0) =
                     homeBullpen(d + 1, 0) Then
                 lvA(d, 2) = Math.Round(CDbl(allPitchersSeasonStats(r + 1, 53)), 1)
                 lvA(d, 3) = CInt(allPitchersSeasonStats(r + 1, 11))
@@ -957,7 +966,7 @@ FillBuH:
                 End If
                 lvA(d, 5) = CInt(allPitchersSeasonStats(r, 7))
 
-            ElseIf r > 0 AndAlso gameType <> "S" And allPitchersSeasonStats(r + 1, 1) = "R" _
+            ElseIf r > 0 AndAlso r < UBound(allPitchersSeasonStats) AndAlso gameType <> "S" And allPitchersSeasonStats(r + 1, 1) = "R" _
                 AndAlso allPitchersSeasonStats(r + 1, 0) = homeBullpen(d + 1, 0) Then
                 lvA(d, 2) = Math.Round(CDbl(allPitchersSeasonStats(r + 1, 53)), 1)
                 lvA(d, 3) = CInt(allPitchersSeasonStats(r + 1, 11))
@@ -981,6 +990,7 @@ FillBuH:
             If startMacroOn = False Then General.endMacro()
         Else
             FormM = Nothing
+            If startMacroOn = False Then General.endMacro()
         End If
 
     End Sub
