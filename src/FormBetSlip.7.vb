@@ -79,18 +79,18 @@ Partial Public Class FormBetSlip
                         ' -120 stays "-120".
                         If oddsFormat = "US" Then
                             If lineId(0, 1) > 0 Then
-                                bOdd = "+" & Format(lineId(0, 1), "0")
+                                bOddNow = "+" & Format(lineId(0, 1), "0")
                             Else
-                                bOdd = Format(lineId(0, 1), "0")
+                                bOddNow = Format(lineId(0, 1), "0")
                             End If
 
                             If betSlipArray(i, 7) > 0 Then
-                                bOddNow = "+" & Format(betSlipArray(i, 7), "0")
+                                bOdd = "+" & Format(betSlipArray(i, 7), "0")
                             Else
-                                bOddNow = Format(betSlipArray(i, 7), "0")
+                                bOdd = Format(betSlipArray(i, 7), "0")
                             End If
                             msg = betSlipArray(i, 2) & "@" & betSlipArray(i, 3) & vbNewLine & _
-                                    "Odds changed: " & bOddNow & " -> " & bOdd & vbNewLine & _
+                                    "Odds changed: " & bOdd & " -> " & bOddNow & vbNewLine & _
                                     vbNewLine & _
                                     "Place bet?"
                         Else
