@@ -7,7 +7,7 @@ Module ModuleSim
         Dim windArr As String
         Dim windDirection As Integer
         Dim wAvg As Double
-        Dim rw, cl, windRow As Integer
+        Dim rw, cl, windCol As Integer
         Dim c, c1, c2 As Integer
         Dim bo As Double
         Dim awayPPitProb(19, 14), awayPBatProb(19, 14)
@@ -174,12 +174,12 @@ Module ModuleSim
                         End If
                     Next c
                     ' find the wind column
-                    windRow = findMatchArr(weatherWind, dataArray(0, 3), 0, 0, True)
+                    windCol = findMatchArr(weatherWind, dataArray(0, 3), 0, 0, True)
                     cl = findMatchArr(weatherWind, desTeams(homeTeamRow, 5), 0, 0, False)
                     ' An index of 0 counts as no match. In that case windDirection keeps its
                     ' earlier value, which is 0 on the first row.
-                    If cl > 0 And windRow > 0 Then
-                        windDirection = weatherWind(cl, windRow)
+                    If cl > 0 And windCol > 0 Then
+                        windDirection = weatherWind(cl, windCol)
                     End If
                     Select Case windDirection
                         Case 0
@@ -204,24 +204,24 @@ Module ModuleSim
                     ' each hit type (1B, 2B, 3B, HR tables of the same layout).
                     ' Direction 8 keeps the temperature factors.
                     If windArr <> "" Then
-                        windRow = UBound(weatherWind1B, 2)
+                        windCol = UBound(weatherWind1B, 2)
                         For c = 1 To UBound(weatherWind1B, 2) - 1
-                            ' A wind speed of 0 uses wind row 1.
+                            ' A wind speed of 0 uses wind column 1.
                             If CInt(dataArray(0, 4)) = 0 Then
-                                windRow = 1
+                                windCol = 1
                                 Exit For
                             Else
                                 If CInt(dataArray(0, 4)) > CInt(weatherWind1B(0, c)) And CInt(dataArray(0, 4)) <= CInt(weatherWind1B(0, c + 1)) Then
-                                    windRow = c
+                                    windCol = c
                                     Exit For
                                 End If
                             End If
                         Next c
                         cl = findMatchArr(weatherWind1B, windArr, 0, 0, False)
-                        weatherPAdv = weatherWind1B(cl, windRow)
-                        weatherRAdv = weatherWind2B(findMatchArr(weatherWind2B, windArr, 0, 0, False), windRow)
-                        weatherAAdv = weatherWind3B(findMatchArr(weatherWind3B, windArr, 0, 0, False), windRow)
-                        weatherEAdv = weatherWindHR(findMatchArr(weatherWindHR, windArr, 0, 0, False), windRow)
+                        weatherPAdv = weatherWind1B(cl, windCol)
+                        weatherRAdv = weatherWind2B(findMatchArr(weatherWind2B, windArr, 0, 0, False), windCol)
+                        weatherAAdv = weatherWind3B(findMatchArr(weatherWind3B, windArr, 0, 0, False), windCol)
+                        weatherEAdv = weatherWindHR(findMatchArr(weatherWindHR, windArr, 0, 0, False), windCol)
                     End If
                 Else
 noWeather:      weatherPAdv = 1
