@@ -195,15 +195,11 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub PictureBoxCalendar_MouseHover(sender As Object, e As EventArgs) Handles PictureBoxCalendar.MouseHover
-        Dim oldImage As System.Drawing.Image = PictureBoxCalendar.Image
-        PictureBoxCalendar.Image = Image.FromFile(thPath & "pictures\general\calendar_white.png")
-        If oldImage IsNot Nothing Then oldImage.Dispose()
+        showPicture(PictureBoxCalendar, thPath & "pictures\general\calendar_white.png")
     End Sub
 
     Private Sub PictureBoxCalendar_MouseLeave(sender As Object, e As EventArgs) Handles PictureBoxCalendar.MouseLeave
-        Dim oldImage As System.Drawing.Image = PictureBoxCalendar.Image
-        PictureBoxCalendar.Image = Image.FromFile(thPath & "pictures\general\calendar_gray.png")
-        If oldImage IsNot Nothing Then oldImage.Dispose()
+        showPicture(PictureBoxCalendar, thPath & "pictures\general\calendar_gray.png")
     End Sub
 
     Private Sub PictureBoxCalendar_Click(sender As Object, e As EventArgs) Handles PictureBoxCalendar.Click

@@ -99,15 +99,11 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub PictureBoxSim_MouseHover(sender As Object, e As EventArgs) Handles PictureBoxSim.MouseHover
-        Dim oldImage As System.Drawing.Image = PictureBoxSim.Image
-        PictureBoxSim.Image = Image.FromFile(thPath + "pictures\general\play_green.png")
-        If oldImage IsNot Nothing Then oldImage.Dispose()
+        showPicture(PictureBoxSim, thPath + "pictures\general\play_green.png")
     End Sub
 
     Private Sub PictureBoxSim_MouseLeave(sender As Object, e As EventArgs) Handles PictureBoxSim.MouseLeave
-        Dim oldImage As System.Drawing.Image = PictureBoxSim.Image
-        PictureBoxSim.Image = Image.FromFile(thPath + "pictures\general\play_gray.png")
-        If oldImage IsNot Nothing Then oldImage.Dispose()
+        showPicture(PictureBoxSim, thPath + "pictures\general\play_gray.png")
     End Sub
 
     Private Sub PictureBoxSim_Click(sender As Object, e As EventArgs) Handles PictureBoxSim.Click

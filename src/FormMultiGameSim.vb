@@ -177,27 +177,19 @@ Public Class FormMultiGameSim
     End Sub
 
     Private Sub PictureBoxSim_MouseHover(sender As Object, e As EventArgs) Handles PictureBoxSim.MouseHover
-        Dim oldImage As System.Drawing.Image = PictureBoxSim.Image
-        PictureBoxSim.Image = Image.FromFile(thPath & "pictures\general\play_green.png")
-        If oldImage IsNot Nothing Then oldImage.Dispose()
+        showPicture(PictureBoxSim, thPath & "pictures\general\play_green.png")
     End Sub
 
     Private Sub PictureBoxSim_MouseLeave(sender As Object, e As EventArgs) Handles PictureBoxSim.MouseLeave
-        Dim oldImage As System.Drawing.Image = PictureBoxSim.Image
-        PictureBoxSim.Image = Image.FromFile(thPath & "pictures\general\play_gray.png")
-        If oldImage IsNot Nothing Then oldImage.Dispose()
+        showPicture(PictureBoxSim, thPath & "pictures\general\play_gray.png")
     End Sub
 
     Private Sub PictureBoxPause_MouseHover(sender As Object, e As EventArgs) Handles PictureBoxPause.MouseHover
-        Dim oldImage As System.Drawing.Image = PictureBoxPause.Image
-        PictureBoxPause.Image = Image.FromFile(thPath & "pictures\general\pause_lightgray.png")
-        If oldImage IsNot Nothing Then oldImage.Dispose()
+        showPicture(PictureBoxPause, thPath & "pictures\general\pause_lightgray.png")
     End Sub
 
     Private Sub PictureBoxPause_MouseLeave(sender As Object, e As EventArgs) Handles PictureBoxPause.MouseLeave
-        Dim oldImage As System.Drawing.Image = PictureBoxPause.Image
-        PictureBoxPause.Image = Image.FromFile(thPath & "pictures\general\pause_gray.png")
-        If oldImage IsNot Nothing Then oldImage.Dispose()
+        showPicture(PictureBoxPause, thPath & "pictures\general\pause_gray.png")
     End Sub
 
     Private Sub PictureBoxPause_Click(sender As Object, e As EventArgs) Handles PictureBoxPause.Click

@@ -234,6 +234,16 @@ Module General
 
     End Sub
 
+    ''' <summary>
+    ''' Shows the picture file f in box and then disposes the picture it showed before, so the
+    ''' earlier image and its file lock are let go.
+    ''' </summary>
+    Public Sub showPicture(box As PictureBox, f As String)
+        Dim oldImage As System.Drawing.Image = box.Image
+        box.Image = Image.FromFile(f)
+        If oldImage IsNot Nothing Then oldImage.Dispose()
+    End Sub
+
     Public Sub startMacro()
         If startMacroOn = False Then
             FormMain.SuspendLayout()

@@ -58,8 +58,6 @@ Module ModuleGcGeneral
         gameType = schedule(gameRow, 4)
 
         With FormMain
-            ' Each picture replaced below is disposed once its box shows the new one.
-            Dim oldImage As System.Drawing.Image
             .LabelMatchup.Text = desTeams(awayTeamRow, 1) & " at " & desTeams(homeTeamRow, 1)
             .LabelMatchupDateTime.Text = Replace(Format(TimeValue(schedule(gameRow, 2)), "h:mm"), ".", ":") & ", " & General.xlDateToDate(schedule(gameRow, 1), "d MMMM, yyyy")
 
@@ -104,9 +102,7 @@ Module ModuleGcGeneral
                 .PanelWeather.Visible = True
                 .LabelForecast.Text = tempWx(1)
                 .PictureBoxWeather1.Visible = True
-                oldImage = .PictureBoxWeather1.Image
-                .PictureBoxWeather1.Image = Image.FromFile(tempWx(5))
-                If oldImage IsNot Nothing Then oldImage.Dispose()
+                General.showPicture(.PictureBoxWeather1, tempWx(5))
                 .LabelTemp1.Text = tempWx(2)
                 .LabelTemp2.Text = tempWx(3)
                 ' LabelTemp2 sits directly after LabelTemp1, so it is repositioned every time
@@ -114,9 +110,7 @@ Module ModuleGcGeneral
                 .LabelTemp2.Left = .LabelTemp1.Left + .LabelTemp1.Width
 
                 If tempWx(6) <> "" Then
-                    oldImage = .PictureBoxWeather2.Image
-                    .PictureBoxWeather2.Image = Image.FromFile(tempWx(6))
-                    If oldImage IsNot Nothing Then oldImage.Dispose()
+                    General.showPicture(.PictureBoxWeather2, tempWx(6))
                 End If
 
                 If tempWx(4) <> "" Then
@@ -260,9 +254,7 @@ cont:
 
 
             'AWAY TEAM
-            oldImage = .PictureBoxAway.Image
-            .PictureBoxAway.Image = Image.FromFile(thPath & "pictures\logos\" & awayTeamShort & ".png")
-            If oldImage IsNot Nothing Then oldImage.Dispose()
+            General.showPicture(.PictureBoxAway, thPath & "pictures\logos\" & awayTeamShort & ".png")
             .LabelTeamAway.Text = desTeams(awayTeamRow, 1)
             .LabelTeamAway2.Text = UCase(desTeams(awayTeamRow, 2))
             .LabelSpTeamAway.Text = UCase(awayTeamShort)
@@ -314,9 +306,7 @@ cont:
                 ' the picture is hidden.
                 If fExists(thPath & "pictures\players\small\" & dataArray(0, 0) & ".png") Then
                     .PictureBoxSpAway2.Visible = True
-                    oldImage = .PictureBoxSpAway2.Image
-                    .PictureBoxSpAway2.Image = Image.FromFile(thPath & "pictures\players\small\" & dataArray(0, 0) & ".png")
-                    If oldImage IsNot Nothing Then oldImage.Dispose()
+                    General.showPicture(.PictureBoxSpAway2, thPath & "pictures\players\small\" & dataArray(0, 0) & ".png")
                 Else
                     .PictureBoxSpAway2.Visible = False
                 End If
@@ -347,9 +337,7 @@ cont:
             End If
 
             'HOME TEAM
-            oldImage = .PictureBoxHome.Image
-            .PictureBoxHome.Image = Image.FromFile(thPath & "pictures\logos\" & homeTeamShort & ".png")
-            If oldImage IsNot Nothing Then oldImage.Dispose()
+            General.showPicture(.PictureBoxHome, thPath & "pictures\logos\" & homeTeamShort & ".png")
             .LabelTeamHome.Text = desTeams(homeTeamRow, 1)
             .LabelTeamHome2.Text = UCase(desTeams(homeTeamRow, 2))
             .LabelSpTeamHome.Text = UCase(homeTeamShort)
@@ -391,9 +379,7 @@ cont:
 
                 If fExists(thPath & "pictures\players\small\" & dataArray(0, 0) & ".png") Then
                     .PictureBoxSpHome2.Visible = True
-                    oldImage = .PictureBoxSpHome2.Image
-                    .PictureBoxSpHome2.Image = Image.FromFile(thPath & "pictures\players\small\" & dataArray(0, 0) & ".png")
-                    If oldImage IsNot Nothing Then oldImage.Dispose()
+                    General.showPicture(.PictureBoxSpHome2, thPath & "pictures\players\small\" & dataArray(0, 0) & ".png")
                 Else
                     .PictureBoxSpHome2.Visible = False
                 End If

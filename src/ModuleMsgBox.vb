@@ -34,9 +34,7 @@ Module ModuleMsgBox
                     .PictureBoxIcon2.Visible = False
                     .PictureBoxIcon3.Visible = False
                     .PictureBoxIcon4.Visible = False
-                    Dim oldIcon As System.Drawing.Image = .PictureBoxIcon.Image
-                    .PictureBoxIcon.Image = Image.FromFile(thPath & "pictures\general\" & img)
-                    If oldIcon IsNot Nothing Then oldIcon.Dispose()
+                    showPicture(.PictureBoxIcon, thPath & "pictures\general\" & img)
                 End If
             End If 'icon
             ' Once the main form is loaded, a file with this name in pictures\general replaces the
@@ -47,9 +45,7 @@ Module ModuleMsgBox
                     .PictureBoxIcon2.Visible = False
                     .PictureBoxIcon3.Visible = False
                     .PictureBoxIcon4.Visible = False
-                    Dim oldIcon As System.Drawing.Image = .PictureBoxIcon.Image
-                    .PictureBoxIcon.Image = Image.FromFile(thPath & "pictures\general\" & img)
-                    If oldIcon IsNot Nothing Then oldIcon.Dispose()
+                    showPicture(.PictureBoxIcon, thPath & "pictures\general\" & img)
                 End If
             End If
             .LabelText.Text = txt
