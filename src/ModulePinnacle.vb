@@ -251,17 +251,19 @@ Module ModulePinnacle
         i1 = InStr(i1, strOdds, "events", CompareMethod.Binary)
 
         ' Each pass starts its search just after the previous event id (i9 + 1). The loop stops
-        ' after 51 events (i6 > 50), even though arrOdds has room for 501.
+        ' after the last id, or after 51 events (i6 > 50), even though arrOdds has room for 501.
         For i8 = i1 To Len(strOdds)
             If i6 > 50 Then
                 Exit For
             End If
+            If InStr(i9 + 1, strOdds, "{""id"":", CompareMethod.Binary) = 0 Then Exit For
             i1 = InStr(i9 + 1, strOdds, "{""id"":", CompareMethod.Binary) + 6
             i2 = InStr(i1, strOdds, "periods", CompareMethod.Binary) - 2
             i9 = i1
-            ' i0 is the start of the next event's id. The "< i0" tests below stop a market from
-            ' being read out of the following event.
+            ' i0 is the start of the next event's id, or the end of the response after the last
+            ' event. The "< i0" tests below stop a market from being read out of the following event.
             i0 = InStr(i1 + 1, strOdds, "{""id"":", CompareMethod.Binary) + 6
+            If i0 = 6 Then i0 = Len(strOdds) + 1
             ' With errors resumed, a slice that fails to convert leaves its cell empty and the
             ' event is still counted.
             On Error Resume Next
@@ -273,7 +275,7 @@ Module ModulePinnacle
                     ' The search is anchored on period number 0, matching periodNumber=0 in the
                     ' line and bet requests.
                     i1 = InStr(i9 + 1, strOdds, "number"":0", CompareMethod.Binary) + 9
-                    If InStr(i1, strOdds, "spreads"":[{""hdp"":", CompareMethod.Binary) < i0 And InStr(i1, strOdds, "home", CompareMethod.Binary) > 0 Then
+                    If InStr(i1, strOdds, "spreads"":[{""hdp"":", CompareMethod.Binary) < i0 And InStr(i1, strOdds, "spreads"":[{""hdp"":", CompareMethod.Binary) > 0 And InStr(i1, strOdds, "home", CompareMethod.Binary) > 0 Then
                         ' The +17 skips spreads":[{"hdp": and lands on the home handicap. The away
                         ' handicap in column 3 is its negation, e.g. home -1.5 gives away 1.5.
                         i1 = InStr(i1, strOdds, "spreads"":[{""hdp"":", CompareMethod.Binary) + 17
@@ -428,9 +430,9 @@ Module ModulePinnacle
             i1 = InStr(1, strResponse, userPass, CompareMethod.Binary) + Len(userPass) + 2
             i2 = InStr(i1, strResponse, ",", CompareMethod.Binary)
             Err.Clear()
-            ' The comma-to-dot form is tried first; if CDbl raises, the dot-to-comma form is
-            ' tried, so either culture separator parses.
-            arrLineId(0, 1) = CDbl(Replace(Mid(strResponse, i1, i2 - i1), ",", "."))
+            ' Both "." and "," become ds first, as in pinnacleLogin, so the value parses under any
+            ' culture; if CDbl still raises, the dot-to-comma form is tried.
+            arrLineId(0, 1) = CDbl(Replace(Replace(Mid(strResponse, i1, i2 - i1), ".", ds), ",", ds))
             If Err.Number <> 0 Then
                 arrLineId(0, 1) = CDbl(Replace(Mid(strResponse, i1, i2 - i1), ".", ","))
             End If
@@ -438,7 +440,7 @@ Module ModulePinnacle
             i1 = InStr(1, strResponse, userPass, CompareMethod.Binary) + Len(userPass) + 2
             i2 = InStr(i1, strResponse, ",", CompareMethod.Binary)
             Err.Clear()
-            arrLineId(0, 2) = CDbl(Replace(Mid(strResponse, i1, i2 - i1), ",", "."))
+            arrLineId(0, 2) = CDbl(Replace(Replace(Mid(strResponse, i1, i2 - i1), ".", ds), ",", ds))
             If Err.Number <> 0 Then
                 arrLineId(0, 2) = CDbl(Replace(Mid(strResponse, i1, i2 - i1), ".", ","))
             End If
@@ -446,7 +448,7 @@ Module ModulePinnacle
             i1 = InStr(1, strResponse, userPass, CompareMethod.Binary) + Len(userPass) + 2
             i2 = InStr(i1, strResponse, ",", CompareMethod.Binary)
             Err.Clear()
-            arrLineId(0, 3) = CDbl(Replace(Mid(strResponse, i1, i2 - i1), ",", "."))
+            arrLineId(0, 3) = CDbl(Replace(Replace(Mid(strResponse, i1, i2 - i1), ".", ds), ",", ds))
             If Err.Number <> 0 Then
                 arrLineId(0, 3) = CDbl(Replace(Mid(strResponse, i1, i2 - i1), ".", ","))
             End If
@@ -454,7 +456,7 @@ Module ModulePinnacle
             i1 = InStr(1, strResponse, userPass, CompareMethod.Binary) + Len(userPass) + 2
             i2 = InStr(i1, strResponse, ",", CompareMethod.Binary)
             Err.Clear()
-            arrLineId(0, 0) = CDbl(Replace(Mid(strResponse, i1, i2 - i1), ",", "."))
+            arrLineId(0, 0) = CDbl(Replace(Replace(Mid(strResponse, i1, i2 - i1), ".", ds), ",", ds))
             If Err.Number <> 0 Then
                 arrLineId(0, 0) = CDbl(Replace(Mid(strResponse, i1, i2 - i1), ".", ","))
             End If

@@ -21,6 +21,9 @@ Public Class BookmakerTests
             ' The second game of a doubleheader gets its own key.
             Assert.Equal("2017-02-24-nyamlb-chnmlb-2", fixtures(1, 1))
             Dim odds = pinnacleGetOdds()
+            ' One row for each offered event, and the last one has its odds too.
+            Assert.Equal(fixtures.GetLength(0), odds.GetLength(0))
+            Assert.IsType(Of Double)(odds(UBound(odds), 1))
             ' The line repeats the odds' price for the away moneyline (TEAM1).
             Dim line = pinnacleGetLineId(3, 246, fixtures(0, 0), "Moneyline", "TEAM1")
             Assert.Equal(odds(0, 1), line(0, 1))

@@ -32,9 +32,9 @@ Public Module Bookmaker
                 Case "/v1/client/balance"
                     body = "{""availableBalance"":" & (StartBalance - staked).ToString("0.00", Invariant) & ",""outstandingTransactions"":" & staked.ToString("0.00", Invariant) & ",""currency"":""USD""}"
                 Case "/v1/fixtures"
-                    body = Leagues("league", AddressOf Fixture, "")
+                    body = Leagues("league", AddressOf Fixture)
                 Case "/v1/odds"
-                    body = Leagues("leagues", AddressOf OddsEvent, ",{""id"":""end""}")
+                    body = Leagues("leagues", AddressOf OddsEvent)
                 Case "/v1/line"
                     body = Line(Val(q("eventId")), q("leagueId"), q("betType") & "|" & If(q("team"), q("side")), q("handicap"))
                 Case Else
@@ -75,13 +75,12 @@ Public Module Bookmaker
         Return games
     End Function
 
-    ' The offered games by league; empty when there are none. The odds end with {"id":"end"}
-    ' after the last event, since their reader bounds each event by the next "{"id":".
-    Private Function Leagues(name As String, eventText As Func(Of Game, Dictionary(Of String, String()), String), last As String) As String
+    ' The offered games by league; empty when there are none.
+    Private Function Leagues(name As String, eventText As Func(Of Game, Dictionary(Of String, String()), String)) As String
         Dim groups = Offered().GroupBy(Function(g) g.League).ToList(), teams = WebPages.TeamTable()
         If groups.Count = 0 Then Return ""
-        Return "{""sportId"":3,""" & name & """:[" & String.Join(",", groups.Select(Function(l, n) "{""id"":" & l.Key & ",""events"":[" &
-            String.Join(",", l.Select(Function(g) eventText(g, teams))) & If(n = groups.Count - 1, last, "") & "]}")) & "]}"
+        Return "{""sportId"":3,""" & name & """:[" & String.Join(",", groups.Select(Function(l) "{""id"":" & l.Key & ",""events"":[" &
+            String.Join(",", l.Select(Function(g) eventText(g, teams))) & "]}")) & "]}"
     End Function
 
     Private Function Fixture(g As Game, teams As Dictionary(Of String, String())) As String
