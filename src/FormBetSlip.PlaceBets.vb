@@ -10,12 +10,12 @@ Partial Public Class FormBetSlip
 
         Call ImportTextFile(thPath & "user\betSlip.txt", False) 'dataArray keeps lines from text file
         Dim betSlipArray As Object = dataArray
-        ' Same shape as the slip. Rows are filled only as they are processed, and are written to
-        ' history only if no row set errMsg.
+        ' Same shape as the slip. Rows are filled only as they are processed; if a row sets
+        ' errMsg, the rows before it are written to history and leave the slip.
         Dim dataArray2(UBound(betSlipArray), UBound(betSlipArray, 2)) 'array to hold bet info
         For i As Integer = 0 To UBound(betSlipArray)
-            ' Every row is checked, ticked or not. A stake of zero or less stops the loop and
-            ' nothing is written to history.
+            ' Every row is checked, ticked or not. A stake of zero or less stops the loop there,
+            ' as the errors below do.
             If betSlipArray(i, 10) <= 0 Then '"BET SIZE MUST BE > 0." 
                 errMsg = "BET SIZE MUST BE > 0."
                 Exit For
@@ -119,7 +119,7 @@ Partial Public Class FormBetSlip
                     If IsNumeric(lineId(0, 0)) Then
                         Dim betPlaced = pinnaclePlaceBet(sportId, leagueId, eventId, lineId(0, 0), betType, betSlipArray(i, 10), betSelection, lineId(0, 2), lineId(0, 3), handicap)
                         ' Any reply other than "BET ACCEPTED" becomes the error and stops the
-                        ' loop. Bets placed earlier in the loop are not written to history.
+                        ' loop. Bets placed earlier in the loop still go to history below.
                         If betPlaced(0, 0) <> "BET ACCEPTED" Then
                             errMsg = betSlipArray(i, 2) & "@" & betSlipArray(i, 3) & vbNewLine & betPlaced(0, 0)
                             Exit For
@@ -172,6 +172,17 @@ Partial Public Class FormBetSlip
             FormMain.LabelBetSlip.Visible = False
             Application.DoEvents()
         Else
+            ' The rows handled before the error, bets the bookmaker accepted among them, are stored
+            ' as above and leave the slip, so that placing again does not send them twice.
+            Dim handled = removeEmptyRows(dataArray2, 0)
+            If UBound(handled) >= 0 Then
+                Call writeArrayToFile(thPath & "user\betHistory.txt", handled, True)
+                My.Computer.FileSystem.WriteAllText(thPath & "user\betHistory.txt", Environment.NewLine, True, System.Text.Encoding.ASCII)
+                For i As Integer = 0 To UBound(handled)
+                    betSlipArray(i, 0) = ""
+                Next
+                Call writeArrayToFile(thPath & "user\betSlip.txt", removeEmptyRows(betSlipArray, 0), False)
+            End If
             Call showMsgBox("warning.png",
                 errMsg,
                 False,
@@ -179,6 +190,11 @@ Partial Public Class FormBetSlip
                 "Cancel",
                 Me.Left + Me.Width / 2 - FormMsgBox.Width / 2 - 18,
                 Me.Top + Me.Height / 2 - FormMsgBox.Height / 2 + 48)
+            ' As after removing a bet, the slip is shown again from the shorter file.
+            If UBound(handled) >= 0 Then
+                Me.Close()
+                My.Forms.FormBetSlip.Show()
+            End If
         End If
     End Sub
 

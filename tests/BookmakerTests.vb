@@ -63,6 +63,43 @@ Public Class BookmakerTests
     End Sub
 
     ''' <summary>
+    ''' Placing the slip: a bet the bookmaker accepts is stored in bet history and leaves the slip
+    ''' even when a later bet is refused, so that placing again sends only the refused one.
+    ''' </summary>
+    <Fact>
+    Public Sub PlacedBetsAreStoredWhenALaterOneIsRefused()
+        Dim main = OpenMainForm()
+        screenSize = Windows.Forms.Screen.PrimaryScreen.Bounds
+        Directory.CreateDirectory(Path.Combine(thPath.TrimEnd("\"c), "user", "lineups"))
+        Dim user = Path.Combine(thPath.TrimEnd("\"c), "user")
+        Dim bets = {"nya,,137,0.46,1.09,2", "chn,,-162,0.54,0.88,600"}.Select(Function(b) "2017-02-24-nyamlb-chnmlb-1,42790,nya,chn,ML," & b & ",yes,").ToArray()
+        Dim listener = StartHost()
+        Dim answer = AnswerBoxes(True)
+        Try
+            pinUserId = "thuser"
+            pinPassword = "thpass"
+            pinnacleLogin()
+            pinLastUpdate = 0
+            Click(main.LabelRefresh)
+            File.WriteAllLines(Path.Combine(user, "betSlip.txt"), bets)
+            Dim slip = TheHandicapper.My.MyProject.Forms.FormBetSlip
+            slip.Show()
+            Click(slip.LabelPlaceBets)
+        Finally
+            answer.Stop()
+            listener.Close()
+            Environment.SetEnvironmentVariable("TH_API_PROXY", Nothing)
+        End Try
+        Dim shown = TheHandicapper.My.MyProject.Forms.FormBetSlip
+        Dim panels = {shown.PanelBet01.Visible, shown.PanelBet02.Visible}
+        shown.Close()
+        Assert.Contains(BoxTexts, Function(t) t.Contains("BET AMOUNT TOO HIGH"))
+        Assert.StartsWith(bets(0).TrimEnd(","c), File.ReadAllLines(Path.Combine(user, "betHistory.txt")).Single())
+        Assert.Equal({bets(1)}, File.ReadAllLines(Path.Combine(user, "betSlip.txt")))
+        Assert.Equal({True, False}, panels)
+    End Sub
+
+    ''' <summary>
     ''' A bet's delete box drops that bet from user\betSlip.txt and shows the slip again from the
     ''' shorter file; the last bet's removes the file. The slip's width follows its scaled controls.
     ''' </summary>
