@@ -97,32 +97,31 @@ Module ModuleHTML
             awayBa(i, 7) = dataArray(i, 13)
             awayBa(i, 8) = dataArray(i, 14)
 
-            ' Totals go to row 10. That is the extra last row only when the file holds a header
-            ' row plus nine batter rows. The pitching blocks use UBound + 1 instead.
+            ' Totals go to the extra last row, UBound + 1, as in the pitching blocks.
             If i > 0 Then
                 For j = 1 To UBound(awayBa, 2)
                     If j = 8 Then
                         ' Column 8 is summed weighted by column 1, so the totals row can show a
                         ' weighted average. Example: .250 over 4 and .500 over 2 give (1.0 + 1.0)
                         ' / 6 = .333.
-                        awayBa(10, j) = awayBa(10, j) + (awayBa(i, j) * awayBa(i, 1))
+                        awayBa(UBound(dataArray, 1) + 1, j) = awayBa(UBound(dataArray, 1) + 1, j) + (awayBa(i, j) * awayBa(i, 1))
                     Else
-                        awayBa(10, j) = awayBa(10, j) + awayBa(i, j)
+                        awayBa(UBound(dataArray, 1) + 1, j) = awayBa(UBound(dataArray, 1) + 1, j) + awayBa(i, j)
                     End If
                 Next j
             End If
 
             If i = UBound(dataArray, 1) Then
-                awayBa(10, 0) = "TOTALS"
+                awayBa(UBound(dataArray, 1) + 1, 0) = "TOTALS"
                 ' The weighted sum is divided by the column 1 total. A column 1 total of zero
                 ' makes this a division by zero.
-                awayBa(10, 8) = Format(awayBa(10, 8) / awayBa(10, 1), "0.000")
+                awayBa(UBound(dataArray, 1) + 1, 8) = Format(awayBa(UBound(dataArray, 1) + 1, 8) / awayBa(UBound(dataArray, 1) + 1, 1), "0.000")
             End If
         Next i
 
         importTextFile(thPath & "user\game_data\" & gameId2 & "\simBatHome.txt", 0)
         ' Same layout and column order as awayBa, built from simBatHome.txt, with totals again in
-        ' row 10.
+        ' the extra last row.
         Dim homeBa(UBound(dataArray, 1) + 1, 8)
         For i = 0 To UBound(dataArray, 1)
             If i = 0 Then
@@ -142,16 +141,16 @@ Module ModuleHTML
             If i > 0 Then
                 For j = 1 To UBound(homeBa, 2)
                     If j = 8 Then
-                        homeBa(10, j) = homeBa(10, j) + (homeBa(i, j) * homeBa(i, 1))
+                        homeBa(UBound(dataArray, 1) + 1, j) = homeBa(UBound(dataArray, 1) + 1, j) + (homeBa(i, j) * homeBa(i, 1))
                     Else
-                        homeBa(10, j) = homeBa(10, j) + homeBa(i, j)
+                        homeBa(UBound(dataArray, 1) + 1, j) = homeBa(UBound(dataArray, 1) + 1, j) + homeBa(i, j)
                     End If
                 Next j
             End If
 
             If i = UBound(dataArray, 1) Then
-                homeBa(10, 0) = "TOTALS"
-                homeBa(10, 8) = Format(homeBa(10, 8) / homeBa(10, 1), "0.000")
+                homeBa(UBound(dataArray, 1) + 1, 0) = "TOTALS"
+                homeBa(UBound(dataArray, 1) + 1, 8) = Format(homeBa(UBound(dataArray, 1) + 1, 8) / homeBa(UBound(dataArray, 1) + 1, 1), "0.000")
             End If
         Next i
 
@@ -836,7 +835,6 @@ Module ModuleHTML
                 Else
                     bStatus = betResult(dataArray(i, 0), dataArray(i, 4), dataArray(i, 5), 0) 'fetch bet status
                 End If
-                bStatus = betResult(dataArray(i, 0), dataArray(i, 4), dataArray(i, 5), 0) 'get status from resultsfile
                 'calculate the return in units
                 If bStatus = "win" Then
                     y = (UsToEur((dataArray(i, 7))) * CDbl(dataArray(i, 10))) - CDbl(dataArray(i, 10))

@@ -51,11 +51,14 @@ Public Class JobTests
         Click(main.LabelBetHistory)
         File.WriteAllLines(UserFile("betHistory.txt"), {
             "2017-02-22-chnmlb-nyamlb-1,42788,chn,nya,ML,nya,,-120,0.55,1.02,2,no,42787.6",
-            "2017-02-23-nyamlb-chnmlb-1,42789,nya,chn,TOT,Over,8.5,-105,0.52,1.01,2,no,42788.6"})
+            "2017-02-23-nyamlb-chnmlb-1,42789,nya,chn,TOT,Over,8.5,-105,0.52,1.01,2,no,42788.6",
+            "2017-02-22-chnmlb-nyamlb-1,42788,chn,nya,RL,nya,-2.5,150,0.45,1.02,2,no,42787.6"})
         Click(main.LabelBetHistory)
         answer.Stop()
         Assert.Empty(BoxTexts)
         Assert.Contains("<table", File.ReadAllText(UserFile("betHistory.html")))
+        ' The home pick's run line is settled with its -2.5 in the groups too: a 4-2 win loses it.
+        Assert.Contains("<td id=Style3>Home</td><td id=Style1>-0.3</td><td id=Style1>1.7</td><td id=Style1>-2.0</td>", File.ReadAllText(UserFile("betHistory.html")))
     End Sub
 
     <Fact>
