@@ -136,10 +136,10 @@ Module General
         Dim outArr, tempArr(UBound(inArr), UBound(inArr, 2))
         Dim i As Integer, c As Integer, r As Integer
 
-        For i = 1 To UBound(inArr)
-            If inArr(i, col) <> inArr(i - 1, col) And inArr(i - 1, col) <> "" Then
+        For i = 0 To UBound(inArr)
+            If (i = UBound(inArr) OrElse inArr(i, col) <> inArr(i + 1, col)) And inArr(i, col) <> "" Then
                 For c = 0 To UBound(inArr, 2)
-                    tempArr(r, c) = inArr(i - 1, c)
+                    tempArr(r, c) = inArr(i, c)
                 Next c
                 r += 1
             End If
