@@ -39,35 +39,13 @@ Public Class BookmakerTests
         End Try
     End Sub
 
-    <Fact>
-    Public Sub RefreshWhileLoggedInShowsEachGamesOdds()
-        Dim main = OpenMainForm()
-        Directory.CreateDirectory(Path.Combine(thPath.TrimEnd("\"c), "user", "lineups"))
-        Dim listener = StartHost()
-        Try
-            pinUserId = "thuser"
-            pinPassword = "thpass"
-            pinnacleLogin()
-            pinLastUpdate = 0
-            Click(main.LabelRefresh)
-        Finally
-            listener.Close()
-            Environment.SetEnvironmentVariable("TH_API_PROXY", Nothing)
-        End Try
-        Dim games = Path.Combine(thPath.TrimEnd("\"c), "user", "game_data")
-        Assert.NotEqual(File.ReadAllText(Path.Combine(games, "2017-02-24-nyamlb-chnmlb-1", "pinEventId.txt")),
-                        File.ReadAllText(Path.Combine(games, "2017-02-24-nyamlb-chnmlb-2", "pinEventId.txt")))
-        Assert.Single(File.ReadAllLines(Path.Combine(games, "2017-02-24-nyamlb-chnmlb-1", "pinMl.txt")))
-        Assert.NotEqual("-", main.LabelMlOddsAway.Text)
-        Assert.NotEqual("-", main.LabelMlOddsHome.Text)
-    End Sub
-
     ''' <summary>
-    ''' Placing the slip: a bet the bookmaker accepts is stored in bet history and leaves the slip
-    ''' even when a later bet is refused, so that placing again sends only the refused one.
+    ''' Refresh while logged in writes each game's odds. Placing the slip then stores a bet the
+    ''' bookmaker accepts in bet history and takes it off the slip even when a later bet is
+    ''' refused, so that placing again sends only the refused one.
     ''' </summary>
     <Fact>
-    Public Sub PlacedBetsAreStoredWhenALaterOneIsRefused()
+    Public Sub RefreshWhileLoggedInShowsEachGamesOddsAndPlacedBetsAreStored()
         Dim main = OpenMainForm()
         screenSize = Windows.Forms.Screen.PrimaryScreen.Bounds
         Directory.CreateDirectory(Path.Combine(thPath.TrimEnd("\"c), "user", "lineups"))
@@ -93,6 +71,13 @@ Public Class BookmakerTests
         Dim shown = TheHandicapper.My.MyProject.Forms.FormBetSlip
         Dim panels = {shown.PanelBet01.Visible, shown.PanelBet02.Visible}
         shown.Close()
+        Dim games = Path.Combine(user, "game_data")
+        Assert.NotEqual(File.ReadAllText(Path.Combine(games, "2017-02-24-nyamlb-chnmlb-1", "pinEventId.txt")),
+                        File.ReadAllText(Path.Combine(games, "2017-02-24-nyamlb-chnmlb-2", "pinEventId.txt")))
+        Assert.Single(File.ReadAllLines(Path.Combine(games, "2017-02-24-nyamlb-chnmlb-1", "pinMl.txt")))
+        Assert.NotEqual("-", main.LabelMlOddsAway.Text)
+        Assert.NotEqual("-", main.LabelMlOddsHome.Text)
+
         Assert.Contains(BoxTexts, Function(t) t.Contains("BET AMOUNT TOO HIGH"))
         Assert.StartsWith(bets(0).TrimEnd(","c), File.ReadAllLines(Path.Combine(user, "betHistory.txt")).Single())
         Assert.Equal({bets(1)}, File.ReadAllLines(Path.Combine(user, "betSlip.txt")))
