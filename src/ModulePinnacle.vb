@@ -256,8 +256,8 @@ Module ModulePinnacle
             If i6 > 50 Then
                 Exit For
             End If
-            If InStr(i9 + 1, strOdds, "{""id"":", CompareMethod.Binary) = 0 Then Exit For
             i1 = InStr(i9 + 1, strOdds, "{""id"":", CompareMethod.Binary) + 6
+            If i1 = 6 Then Exit For
             i2 = InStr(i1, strOdds, "periods", CompareMethod.Binary) - 2
             i9 = i1
             ' i0 is the start of the next event's id, or the end of the response after the last
